@@ -410,7 +410,7 @@ namespace AxCHILKATFTP2Lib
 		///set the abort parameter to non-zero to cause the current upload or download
 		///to abort.
 		/// </summary>
-		public virtual void AbortCheck (out int abort)
+		public virtual void AbortCheck (ref int abort)
 		{
 			// A new event object is made for each check, so an abort request set on an earlier
 			// call is not carried over; a handler that wants to abort must set it again each time.
@@ -428,12 +428,12 @@ namespace AxCHILKATFTP2Lib
 		///file. Applications can set the skip argument to non-zero to cause the
 		///download to be skipped.
 		/// </summary>
-		public virtual void BeginDownloadFile (string path, out int skip)
+		public virtual void BeginDownloadFile (string path, ref int skip)
 		{
 			_IChilkatFtp2Events_BeginDownloadFileEvent e = 
 				new _IChilkatFtp2Events_BeginDownloadFileEvent(path);
 			parent.RaiseOnBeginDownloadFile(parent, e);
-			// Copies the handler's choice back into the out parameter the component reads. The
+			// Copies the handler's choice back into the ref parameter the component reads. The
 			// event object starts with skip at 0, so the file is downloaded unless a handler sets
 			// a non-zero value.
 			skip = e.skip;
@@ -456,7 +456,7 @@ namespace AxCHILKATFTP2Lib
 		///An application may skip verification by setting it to 1.
 		///Note: This event is only fired during recursive downloads.
 		/// </summary>
-		public virtual void VerifyDownloadDir (string path, out int skip)
+		public virtual void VerifyDownloadDir (string path, ref int skip)
 		{
 			_IChilkatFtp2Events_VerifyDownloadDirEvent e = 
 				new _IChilkatFtp2Events_VerifyDownloadDirEvent(path);
@@ -471,12 +471,12 @@ namespace AxCHILKATFTP2Lib
 		///Fired during recursive uploads on each file immediately before uploading.
 		///Note: This event is only fired during recursive uploads.
 		/// </summary>
-		public virtual void BeginUploadFile (string path, out int skip)
+		public virtual void BeginUploadFile (string path, ref int skip)
 		{
 			_IChilkatFtp2Events_BeginUploadFileEvent e = 
 				new _IChilkatFtp2Events_BeginUploadFileEvent(path);
 			parent.RaiseOnBeginUploadFile(parent, e);
-			// The out parameter must be assigned on every path, and this line does it from e.skip,
+			// The ref parameter is overwritten on every path, and this line does it from e.skip,
 			// which is 0 unless a handler changed it, so the file is uploaded by default.
 			skip = e.skip;
 		}
@@ -496,7 +496,7 @@ namespace AxCHILKATFTP2Lib
 		///immediately before entering the directory.
 		///Note: This event is only fired during recursive uploads.
 		/// </summary>
-		public virtual void VerifyUploadDir (string path, out int skip)
+		public virtual void VerifyUploadDir (string path, ref int skip)
 		{
 			_IChilkatFtp2Events_VerifyUploadDirEvent e = 
 				new _IChilkatFtp2Events_VerifyUploadDirEvent(path);
@@ -510,7 +510,7 @@ namespace AxCHILKATFTP2Lib
 		///Fired immediately before a remote directory is deleted in a recursive DeleteTree method call.
 		///Note: This event is only fired during recursive operations such as DeleteTree.
 		/// </summary>
-		public virtual void VerifyDeleteDir (string path, out int skip)
+		public virtual void VerifyDeleteDir (string path, ref int skip)
 		{
 			_IChilkatFtp2Events_VerifyDeleteDirEvent e = 
 				new _IChilkatFtp2Events_VerifyDeleteDirEvent(path);
@@ -524,7 +524,7 @@ namespace AxCHILKATFTP2Lib
 		///Fired on each remote file before the file is deleted.
 		///Note: This event is only fired during recursive deletes.
 		/// </summary>
-		public virtual void VerifyDeleteFile (string path, out int skip)
+		public virtual void VerifyDeleteFile (string path, ref int skip)
 		{
 			_IChilkatFtp2Events_VerifyDeleteFileEvent e = 
 				new _IChilkatFtp2Events_VerifyDeleteFileEvent(path);
