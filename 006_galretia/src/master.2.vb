@@ -119,7 +119,7 @@ Partial Public Class master
         End Select
         ' The year becomes num. It is split into three groups of up to three digits each:
         ' millions, thousands, and the last three digits. Each group is worded by the same steps:
-        ' the hundreds word, then the tens, then the units, joined with " و".
+        ' the hundreds word, then the tens, then the units, joined with " و ".
         x1 = Left(dd, 4)
         num = Val(x1)
 
@@ -221,7 +221,7 @@ Partial Public Class master
                     If t2 = "" Then
                         t2 = x2
                     Else
-                        t2 = t2 & " و" & x2
+                        t2 = t2 & " و " & x2
                     End If
                 End If
                 If ttt Then
@@ -252,13 +252,13 @@ Partial Public Class master
                         If t2 = "" Then
                             t2 = x2
                         Else
-                            t2 = t2 & " و" & x2
+                            t2 = t2 & " و " & x2
                         End If
                     End If
                 End If
             End If
             ' For a group below 100, t2 starts empty. The first word is then taken as it is, with
-            ' no " و" in front.
+            ' no " و " in front.
             If grp < 100 Then
                 num2 = grp Mod 100
                 ss = num2 \ 10
@@ -309,7 +309,7 @@ Partial Public Class master
                     If t2 = "" Then
                         t2 = x2
                     Else
-                        t2 = t2 & " و" & x2
+                        t2 = t2 & " و " & x2
                     End If
                 End If
                 If ttt Then
@@ -340,7 +340,7 @@ Partial Public Class master
                         If t2 = "" Then
                             t2 = x2
                         Else
-                            t2 = t2 & " و" & x2
+                            t2 = t2 & " و " & x2
                         End If
                     End If
                 End If
@@ -435,7 +435,7 @@ Partial Public Class master
                         If t2 = "" Then
                             t2 = x2
                         Else
-                            t2 = t2 & " و" & x2
+                            t2 = t2 & " و " & x2
                         End If
                     End If
                     If ttt Then
@@ -466,7 +466,7 @@ Partial Public Class master
                             If t2 = "" Then
                                 t2 = x2
                             Else
-                                t2 = t2 & " و" & x2
+                                t2 = t2 & " و " & x2
                             End If
                         End If
                     End If
@@ -521,7 +521,7 @@ Partial Public Class master
                         If t2 = "" Then
                             t2 = x2
                         Else
-                            t2 = t2 & " و" & x2
+                            t2 = t2 & " و " & x2
                         End If
                     End If
                     If ttt Then
@@ -552,7 +552,7 @@ Partial Public Class master
                             If t2 = "" Then
                                 t2 = x2
                             Else
-                                t2 = t2 & " و" & x2
+                                t2 = t2 & " و " & x2
                             End If
                         End If
                     End If
@@ -581,7 +581,7 @@ Partial Public Class master
             num2 = 0
             grp = grp
             ' For 402 the hundreds digit is 4. The tens digit is 0, so no tens word is added, and
-            ' the units word for 2 is joined with " و".
+            ' the units word for 2 is joined with " و ".
             If grp >= 100 Then
                 ss = grp \ 100
                 Select Case ss
@@ -654,7 +654,7 @@ Partial Public Class master
                     If t2 = "" Then
                         t2 = x2
                     Else
-                        t2 = t2 & " و" & x2
+                        t2 = t2 & " و " & x2
                     End If
                 End If
                 If ttt Then
@@ -685,7 +685,7 @@ Partial Public Class master
                         If t2 = "" Then
                             t2 = x2
                         Else
-                            t2 = t2 & " و" & x2
+                            t2 = t2 & " و " & x2
                         End If
                     End If
                 End If
@@ -740,7 +740,7 @@ Partial Public Class master
                     If t2 = "" Then
                         t2 = x2
                     Else
-                        t2 = t2 & " و" & x2
+                        t2 = t2 & " و " & x2
                     End If
                 End If
                 If ttt Then
@@ -771,7 +771,7 @@ Partial Public Class master
                         If t2 = "" Then
                             t2 = x2
                         Else
-                            t2 = t2 & " و" & x2
+                            t2 = t2 & " و " & x2
                         End If
                     End If
                 End If

@@ -257,7 +257,7 @@ ByVal mobile1 As Control, ByVal p_code As Control, ByVal email As Control, ByVal
                 ad1.Update_by_mcode(f_name.Text, l_name.Text, tel1.Text, fax.Text, mobile1.Text, "", p_code.Text, email.Text, add.Text, _
                                     major.current_user_read(""), DateAndTime.Now.TimeOfDay.ToString, major.current_date_read("olampus"), Val(num_text.Text))
             Else
-                Dim num As Integer = ad1.max_nummm + 1
+                Dim num As Integer = ad1.max_nummm.GetValueOrDefault + 1
 
                 ad1.Insert(num, f_name.Text, l_name.Text, tel1.Text, fax.Text, mobile1.Text, _
                            "", p_code.Text, email.Text, add.Text, major.current_user_read(""), DateAndTime.Now.TimeOfDay.ToString, major.current_date_read("olampus"), Val(num_text.Text))

@@ -1,0 +1,5 @@
+''' <summary>
+''' The help of the computer-code form (pc).
+''' </summary>
+Public Class lhhh
+End Class

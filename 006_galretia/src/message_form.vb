@@ -1,0 +1,5 @@
+''' <summary>
+''' A message window of the suite.
+''' </summary>
+Public Class message_form
+End Class
