@@ -1,0 +1,51 @@
+Imports System.Reflection
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What a user does around a step: answers the dialogs it opens (message boxes and forms shown with ShowDialog)
+''' and clicks controls. Each answered dialog is kept as "form name: text" (for a message box, its message).
+''' </summary>
+Public Module Ui
+    Public Function Answering(ByVal work As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 40}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If f.Modal AndAlso f.Visible Then
+                                       Dim msg As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       seen.Add(f.Name & ": " & If(msg IsNot Nothing, CStr(msg.GetValue(f)), f.Text))
+                                       f.DialogResult = answer
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            work()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    ''' <summary>Raises the named control's Click, as a click on it does.</summary>
+    Public Sub Click(ByVal f As Control, ByVal name As String)
+        Dim c As Control = f.Controls.Find(name, True)(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Function Find(Of T As Control)(ByVal f As Control, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Lets queued window messages and timers run for a while.</summary>
+    Public Sub Pump(ByVal ms As Integer)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+End Module
