@@ -54,6 +54,7 @@ Public Class Form1
         If MsgBox("کاربر گرامی : آیا میخواهیداز برنامه خارج شوید؟", MsgBoxStyle.OkCancel, "خروج از برنامه") = MsgBoxResult.Ok Then
             Exit Sub
         End If
+        e.Cancel = True
 
     End Sub
 
@@ -506,7 +507,7 @@ skip:
         Dim bb As Integer
 
         Try
-            bb = Val(sett_reader2_all(3, "briderex_qoran"))
+            bb = Val(sett_reader2_all(3, "sybevex"))
             ' Setting 3 at 0 skips the check for this tick only. The timer keeps running, so a
             ' changed setting takes effect without a restart.
             If bb = 0 Then Exit Sub
@@ -579,7 +580,7 @@ skip:
 
  
     Private Sub ButtonItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem26.Click
-        about_us.Show()
+        Call New galretia.about_us().Show()
     End Sub
     Function briderex_killer(ByVal f As String) As String
 
@@ -601,7 +602,7 @@ skip:
     End Function
     Private Sub ButtonItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem37.Click
         Try
-            System.Diagnostics.Process.Start(Application.StartupPath & "\dic_fa_en.exe")
+            System.Diagnostics.Process.Start(Application.StartupPath & "\dic_fa_en.exe", "dic_en_2_farsi2.dll")
         Catch ex As Exception
             MsgBox("فایل مورد نظر نصب نشده است")
         End Try

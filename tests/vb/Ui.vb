@@ -40,6 +40,18 @@ Public Module Ui
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>A form's member that is not a control (an item, a menu entry, a timer), by its name.</summary>
+    Public Function Member(Of T)(ByVal f As Object, ByVal name As String) As T
+        Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim p As PropertyInfo = f.GetType.GetProperty(name, flags)
+        Return CType(If(p IsNot Nothing, p.GetValue(f), f.GetType.GetField(name, flags).GetValue(f)), T)
+    End Function
+
+    ''' <summary>Calls a form's handler or other private method by its name.</summary>
+    Public Sub Run(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object)
+        f.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
     ''' <summary>Lets queued window messages and timers run for a while.</summary>
     Public Sub Pump(ByVal ms As Integer)
         Dim until As Date = Now.AddMilliseconds(ms)
