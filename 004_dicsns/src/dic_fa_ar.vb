@@ -42,7 +42,8 @@ Public Class dic_fa_ar
         Try
             ' The clear runs in its own Try so that a failure here does not stop the language
             ' switch below.
-            Me.DataSet1.dic_ita2far.Clear()
+            Me.Dics_ds.dic_ar2far.Clear()
+            Me.Dics_ds.dic_far2ar.Clear()
         Catch ex As Exception
 
         End Try

@@ -167,7 +167,7 @@ Public Class dic_fa_en_complete
         If curent_col = 2 Then
             ' The new card number is one past the current highest, read before the insert. For
             ' example, if max_num is 41, the card is stored as 42.
-            Dim num As Integer = Me.S0TableAdapter.max_num() + 1
+            Dim num As Integer = Me.S0TableAdapter.max_num().GetValueOrDefault + 1
             If curent_col > -1 And curent_inx > -1 Then
                 tmp_str1 = word_arabi.Text
                 tmp_str2 = TextBox2.Text
@@ -259,7 +259,7 @@ Public Class dic_fa_en_complete
         master.show_hide_progress(1)
         Try
             If curent_col = 2 Then
-                Dim num As Integer = Me.S0TableAdapter.max_num() + 1
+                Dim num As Integer = Me.S0TableAdapter.max_num().GetValueOrDefault + 1
                 If curent_col > -1 And curent_inx > -1 Then
                     ' On this tab the front is the English word and the back is its meaning. Both
                     ' boxes are bound to the current result row.
@@ -346,7 +346,7 @@ Public Class dic_fa_en_complete
         master.show_hide_progress(1)
         Try
             If curent_col = 2 Then
-                Dim num As Integer = Me.S0TableAdapter.max_num() + 1
+                Dim num As Integer = Me.S0TableAdapter.max_num().GetValueOrDefault + 1
                 If curent_col > -1 And curent_inx > -1 Then
                     ' On this tab the sides are swapped: the front is the Persian meaning and the
                     ' back is the English word.

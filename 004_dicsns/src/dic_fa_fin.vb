@@ -145,7 +145,7 @@ Public Class dic_fa_fin
             ' The new card number is the current maximum plus one, so a maximum of 41 gives 42.
             ' This number is kept in cell 2 of the session grid so the delete handler can find the
             ' card again.
-            counter = S0TableAdapter.max_num + 1
+            counter = S0TableAdapter.max_num.GetValueOrDefault + 1
             If column > -1 And row > -1 Then
 
                 val1 = word_arabi.Text
@@ -239,7 +239,7 @@ Public Class dic_fa_fin
         Try
             If current_tab = 2 Then
 
-                counter = S0TableAdapter.max_num + 1
+                counter = S0TableAdapter.max_num.GetValueOrDefault + 1
 
                 If column > -1 And row > -1 Then
                     ' TextBox5 and TextBox2 are bound to the current row, so the card takes that
@@ -323,7 +323,7 @@ Public Class dic_fa_fin
         Try
             If current_tab = 2 Then
 
-                counter = S0TableAdapter.max_num + 1
+                counter = S0TableAdapter.max_num.GetValueOrDefault + 1
 
                 If column > -1 And row > -1 Then
                     ' On this page the front is the Persian text and the back is the Finnish text.

@@ -134,7 +134,7 @@ Public Class dic_fa_spa
 
         If column = 2 Then
             Dim num_max As Nullable(Of Integer) = S0TableAdapter.max_num()
-            num = num_max + 1
+            num = num_max.GetValueOrDefault + 1
 
             If column > -1 And row > -1 Then
                 spa = word_arabi.Text
@@ -231,9 +231,8 @@ Public Class dic_fa_spa
             If column = 2 Then
                 Dim num_max As Nullable(Of Integer) = S0TableAdapter.max_num()
                 ' The new card number is one past the largest existing num; for example, max 41
-                ' gives 42. If max_num returns Nothing, converting Nothing + 1 to Integer throws,
-                ' and the Try below swallows it, so no card is added.
-                num = num_max + 1
+                ' gives 42. While the card table is empty, max_num is Nothing and the first card gets 1.
+                num = num_max.GetValueOrDefault + 1
 
                 If column > -1 And row > -1 Then
                     ' These text boxes are bound to the current row's spa and far, so the saved
@@ -330,7 +329,7 @@ Public Class dic_fa_spa
         Try
             If column = 2 Then
                 Dim num_max As Nullable(Of Integer) = S0TableAdapter.max_num()
-                num = num_max + 1
+                num = num_max.GetValueOrDefault + 1
 
                 If column > -1 And row > -1 Then
                     ' On this page TextBox6 is bound to far and TextBox3 to spa, so the variable

@@ -130,7 +130,7 @@ Public Class dic_fa_swe
         Dim count_rows As Integer
         show_hide_progress(1)
         If colIndex = 2 Then
-            maximum_num = S0TableAdapter.max_num + 1
+            maximum_num = S0TableAdapter.max_num.GetValueOrDefault + 1
             If colIndex > -1 And rowIndex > -1 Then
                 arabic = word_arabi.Text
                 farsi = TextBox2.Text
@@ -206,7 +206,7 @@ Public Class dic_fa_swe
             If kind_board = 2 Then
                 ' The new card number is one past the current maximum, so a maximum of 41 gives
                 ' 42.
-                maximum_num = S0TableAdapter.max_num + 1
+                maximum_num = S0TableAdapter.max_num.GetValueOrDefault + 1
                 If kind_board > -1 And currentRowIndex > -1 Then
                     ' On this tab, the front of the card is the Swedish text and the back is the
                     ' Persian text of the selected row.
@@ -290,7 +290,7 @@ Public Class dic_fa_swe
         show_hide_progress(1)
         Try
             If kind_board = 2 Then
-                Dim maximum_num As Integer = S0TableAdapter.max_num + 1
+                Dim maximum_num As Integer = S0TableAdapter.max_num.GetValueOrDefault + 1
                 If kind_board > -1 And currentRowIndex > -1 Then
                     ' On this tab, the front is the Persian text and the back is the Swedish text.
                     Dim arabic As String = TextBox6.Text
