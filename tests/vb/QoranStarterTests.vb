@@ -86,6 +86,32 @@ Public Class QoranStarterTests
     End Sub
 
     <Fact>
+    Public Sub Dictionary_item_starts_the_English_Persian_dictionary()
+        Dim f = Sidebar()
+        Dim said = Answering(Sub() Member(Of DevComponents.DotNetBar.ButtonItem)(f, "ButtonItem37").RaiseClick())
+        Assert.Empty(said)
+        Threading.Thread.Sleep(3000)
+        ' The dictionary runs as its own process (under Mono: mono dic_fa_en.exe <argument>); with its argument it
+        ' opens a main form and keeps running.
+        Dim running = Process.GetProcesses.Where(Function(p) Command_line(p).Contains("dic_fa_en.exe" & vbNullChar & "dic_en_2_farsi2.dll")).ToList
+        Try
+            Assert.Single(running)
+            Assert.False(running(0).HasExited)
+        Finally
+            running.ForEach(Sub(p) p.Kill())
+        End Try
+        Quit(f)
+    End Sub
+
+    Private Shared Function Command_line(ByVal p As Process) As String
+        Try
+            Return File.ReadAllText("/proc/" & p.Id & "/cmdline")
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
+    <Fact>
     Public Sub Hides_to_the_tray_with_its_hint_and_shows_again()
         Dim f = Sidebar()
         store.sett_writer2_all(25, "1", "briderex_qoran")
