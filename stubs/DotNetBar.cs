@@ -68,6 +68,7 @@ namespace DevComponents.DotNetBar
         public Color TextColor { get; set; }
         public eCornerType CornerTypeTopLeft { get; set; }
         public eCornerType CornerTypeTopRight { get; set; }
+        public string Class { get; set; } = "";
     }
 
     /// <summary>An item of a bar or a button's pop-up: its Click is raised when it is chosen.</summary>
@@ -360,6 +361,12 @@ namespace DevComponents.DotNetBar
         }
     }
 
+    /// <summary>A label with DotNetBar's style setting.</summary>
+    public class LabelX : Label
+    {
+        public eDotNetBarStyle Style { get; set; }
+    }
+
     /// <summary>Rich tooltips: the plain tooltip's settings the designers give.</summary>
     public class SuperTooltip : Component
     {
@@ -389,6 +396,12 @@ namespace DevComponents.DotNetBar.Controls
     }
 
     public class DataGridViewX : DataGridView { }
+
+    /// <summary>A text box with DotNetBar's border setting.</summary>
+    public class TextBoxX : TextBox
+    {
+        public ElementStyle Border { get; } = new ElementStyle();
+    }
 
     public enum eClockStyles { Style1, Style2, Custom }
     public enum eHandStyles { Style1, Style2, Style3, Style4 }
