@@ -190,7 +190,7 @@ Partial Class alarm_book
         Me.MaskedTextBox1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(292, 40)
-        Me.MaskedTextBox1.Mask = "1399/99/99"
+        Me.MaskedTextBox1.Mask = "9999/99/99"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(100, 23)

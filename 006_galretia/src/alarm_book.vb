@@ -143,9 +143,8 @@ Public Class alarm_book
         End If
         Dim frm As New print_select
         ' The Tag is one "@"-separated string: "alarm_book@num<1100@" then the connection string,
-        ' then "@ لیست قرار ها @p@truevch_2012_1". No "@" stands between "true" and "vch_", so
-        ' they form a single field.
-        frm.Tag = Cyvoro.alarm_book.TableName + "@num<1100@" + My.Settings.mainConnectionString + "@ لیست قرار ها " + "@p" + "@true" + "vch_" + "2012_1"
+        ' then "@ لیست قرار ها @p@true@vch_2012_1".
+        frm.Tag = Cyvoro.alarm_book.TableName + "@num<1100@" + My.Settings.mainConnectionString + "@ لیست قرار ها " + "@p" + "@true" + "@vch_" + "2012_1"
         ' The rows are written out before the dialog opens, so the print screen reads the current
         ' list.
         major.grid_print_data_to_xml(Cyvoro, Cyvoro.alarm_book.TableName)

@@ -188,7 +188,7 @@ Partial Class log_list_rep
         Me.to_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.to_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.to_date.Location = New System.Drawing.Point(547, 9)
-        Me.to_date.Mask = "1300/99/99"
+        Me.to_date.Mask = "0000/99/99"
         Me.to_date.Name = "to_date"
         Me.to_date.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.to_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -203,7 +203,7 @@ Partial Class log_list_rep
         Me.from_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.from_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.from_date.Location = New System.Drawing.Point(684, 9)
-        Me.from_date.Mask = "1300/99/99"
+        Me.from_date.Mask = "0000/99/99"
         Me.from_date.Name = "from_date"
         Me.from_date.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.from_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes

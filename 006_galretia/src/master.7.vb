@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports System.Drawing.Printing
 Imports System.Drawing
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 Imports System
 Imports public_objects
 
@@ -23,7 +23,7 @@ Partial Public Class master
         Dim cmd_text As String
         conn_str = conn_string
         cmd_text = sql_cmd
-        Dim sys_cmd2 = New System.Data.OleDb.OleDbDataAdapter(cmd_text, conn_str)
+        Dim sys_cmd2 = New SqliteDataAdapter(cmd_text, TableAdapterBase.OpenConnection(conn_str))
         Dim intcounter As Integer
         intcounter = 0
         sys_cmd2.Fill(CType(xyz, DataTable))
@@ -242,7 +242,7 @@ Partial Public Class master
 
     End Sub
 
-    Function sms_list_adder(ByVal max_num As Integer, ByVal mo_fname As String, ByVal mo_lname As String, ByVal mo_code As Integer, ByVal country_code As Integer, ByVal mobilee As String, ByVal msg As String, ByVal send_date As String, ByVal send_pro_name As String, ByVal group_name As String, ByVal group_code As Integer, Optional ByVal conn_string As String = ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")) As Boolean
+    Function sms_list_adder(ByVal max_num As Integer, ByVal mo_fname As String, ByVal mo_lname As String, ByVal mo_code As Integer, ByVal country_code As Integer, ByVal mobilee As String, ByVal msg As String, ByVal send_date As String, ByVal send_pro_name As String, ByVal group_name As String, ByVal group_code As Integer, Optional ByVal conn_string As String = ("Data Source=|DataDirectory|\data\base\main.db")) As Boolean
         Dim pro_name_list_tb As New galretia.cyvoro4TableAdapters.pro_name_listTableAdapter
         Dim pro_order_value As Int32? = major.sql_agre_query("pro_name_list", "MAX(num) AS max_num", "", conn_string, 0)
         '---------
@@ -285,7 +285,7 @@ Partial Public Class master
         Dim cmd_text As String
         conn_str = conn_string
         cmd_text = sql_cmd
-        Dim sys_cmd2 = New System.Data.OleDb.OleDbDataAdapter(cmd_text, conn_str)
+        Dim sys_cmd2 = New SqliteDataAdapter(cmd_text, TableAdapterBase.OpenConnection(conn_str))
         Dim intcounter As Integer
         intcounter = 0
         sys_cmd2.Fill(CType(xyz, DataTable))
@@ -344,18 +344,17 @@ Partial Public Class master
     End Function
 
     '----------------------------
-    Function sql_agre_query(ByVal table_name As String, ByVal queryy As String, Optional ByVal where_clause As String = "", Optional ByVal conn As String = ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"), Optional ByVal default_value As Int64 = 0) As Double
-        Dim cnnn As New System.Data.OleDb.OleDbConnection
+    Function sql_agre_query(ByVal table_name As String, ByVal queryy As String, Optional ByVal where_clause As String = "", Optional ByVal conn As String = ("Data Source=|DataDirectory|\data\base\main.db"), Optional ByVal default_value As Int64 = 0) As Double
+        Dim cnnn As New SqliteConnection
         Dim sql_cmd As String
         If where_clause = "" Then
             sql_cmd = "SELECT  " & queryy & "  FROM " & table_name
         Else
             sql_cmd = "SELECT  " & queryy & "  FROM " & table_name & " WHERE (" & where_clause & ")"
         End If
-        Dim SQLCOMMAND = New System.Data.OleDb.OleDbCommand(sql_cmd, cnnn)
+        Dim SQLCOMMAND = New SqliteCommand(sql_cmd, cnnn)
         Try
-            cnnn.ConnectionString = conn
-            SQLCOMMAND.Connection.Open()
+            SQLCOMMAND.Connection = TableAdapterBase.OpenConnection(conn)
             Dim adp As Object = SQLCOMMAND.ExecuteScalar
             If IsDBNull(adp) Or adp Is Nothing Then
                 sql_agre_query = 0
@@ -381,7 +380,7 @@ Partial Public Class master
         Else
             sql_cmd = "SELECT " & sql_cmd & " FROM " & table_name & " WHERE (" & where_clause & ")"
         End If
-        Dim sys_cmd2 = New System.Data.OleDb.OleDbDataAdapter(sql_cmd, conn_string)
+        Dim sys_cmd2 = New SqliteDataAdapter(sql_cmd, TableAdapterBase.OpenConnection(conn_string))
 
         Try
             sys_cmd2.Fill(CType(sql_tbl_1r, DataTable))
@@ -404,7 +403,7 @@ Partial Public Class master
         Return dic
     End Function
 
-    Function sql_table_return_query(ByVal table_name As String, ByVal sql_cmd As String, Optional ByVal where_clause As String = "", Optional ByVal conn_string As String = ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")) As DataTable
+    Function sql_table_return_query(ByVal table_name As String, ByVal sql_cmd As String, Optional ByVal where_clause As String = "", Optional ByVal conn_string As String = ("Data Source=|DataDirectory|\data\base\main.db")) As DataTable
 
         Dim sql_tbl As DataTable
         Dim intcounter As Integer
@@ -417,7 +416,7 @@ Partial Public Class master
         Else
             sql_cmd = "SELECT " & sql_cmd & " FROM " & table_name & " WHERE (" & where_clause & ")"
         End If
-        Dim sys_cmd2 = New System.Data.OleDb.OleDbDataAdapter(sql_cmd, conn_string)
+        Dim sys_cmd2 = New SqliteDataAdapter(sql_cmd, TableAdapterBase.OpenConnection(conn_string))
 
         Try
             sys_cmd2.Fill(CType(sql_tbl, DataTable))
@@ -428,7 +427,7 @@ Partial Public Class master
 
     End Function
 
-    Function sql_table_return_date_base(ByVal table_name As String, ByVal date_field As String, ByVal date_value1 As String, ByVal date_value2 As String, ByVal ending_sql As String, Optional ByVal conn_string As String = ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")) As DataTable
+    Function sql_table_return_date_base(ByVal table_name As String, ByVal date_field As String, ByVal date_value1 As String, ByVal date_value2 As String, ByVal ending_sql As String, Optional ByVal conn_string As String = ("Data Source=|DataDirectory|\data\base\main.db")) As DataTable
 
         Dim sql_tbl As DataTable
         Dim intcounter As Integer
@@ -443,7 +442,7 @@ Partial Public Class master
             sql_cmd = "SELECT " & table_name & ".*" & "  FROM " & table_name & " WHERE ([" & date_field & "]" & "  BETWEEN " & date_value1 & "  AND  " & date_value2 & "  AND  " & "(" & ending_sql & " ))"
         End If
 
-        Dim sys_cmd2 = New System.Data.OleDb.OleDbDataAdapter(sql_cmd, conn_string)
+        Dim sys_cmd2 = New SqliteDataAdapter(sql_cmd, TableAdapterBase.OpenConnection(conn_string))
         Try
             sys_cmd2.Fill(CType(sql_tbl, DataTable))
         Catch ex As Exception

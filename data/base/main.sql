@@ -25,6 +25,6 @@ INSERT INTO pro_name_list VALUES (1, 'ارسال گروهی');
 
 CREATE TABLE log_list (ID INTEGER PRIMARY KEY AUTOINCREMENT, num INTEGER, log_date TEXT, action_type TEXT, table_name TEXT, descc TEXT, user_name TEXT, c_date TEXT, c_time TEXT);
 INSERT INTO log_list (num, log_date, action_type, table_name, descc, user_name, c_date, c_time) VALUES
- (1, '1405/09/20', 'ایجاد', 'alarm_book', 'فرم دفتر قرار : ایجاد - num: 1001', 'مدیر', '1405/09/20', '09:00:00'),
- (2, '1405/09/21', 'ویرایش', 'alarm_book', 'فرم دفتر قرار : ویرایش - subject', 'مدیر', '1405/09/21', '10:00:00'),
+ (1, '1405/09/20', 'افزودن', 'alarm_book', 'فرم دفتر قرار : افزودن - num: 1001', 'مدیر', '1405/09/20', '09:00:00'),
+ (2, '1405/09/21', 'اصلاح', 'alarm_book', 'فرم دفتر قرار : اصلاح - subject', 'مدیر', '1405/09/21', '10:00:00'),
  (3, '1405/09/22', 'حذف', 'tel_book', 'فرم دفتر تلفن : حذف - num: 3', 'کاربر', '1405/09/22', '11:00:00');

@@ -52,6 +52,7 @@ Public Class GalretiaTests
 
     <Fact>
     Public Sub Progress_window_shows_its_text_and_closes()
+        major.show_hide_progress(2)
         major.show_hide_progress(1, "در حال ارسال")
         Dim p As Form = Application.OpenForms("progress")
         Assert.NotNull(p)

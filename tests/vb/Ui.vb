@@ -9,14 +9,20 @@ Imports Xunit
 ''' </summary>
 Public Module Ui
     Public Function Answering(ByVal work As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Return Answering(work, Function(f, m) answer)
+    End Function
+
+    ''' <summary>Answers each dialog with what answer returns for it (the form and its message); answer may fill the form first.</summary>
+    Public Function Answering(ByVal work As Action, ByVal answer As Func(Of Form, String, DialogResult)) As List(Of String)
         Dim seen As New List(Of String)
         Dim t As New Timer With {.Interval = 40}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                                    If f.Modal AndAlso f.Visible Then
                                        Dim msg As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       seen.Add(f.Name & ": " & If(msg IsNot Nothing, CStr(msg.GetValue(f)), f.Text))
-                                       f.DialogResult = answer
+                                       Dim text As String = If(msg IsNot Nothing, CStr(msg.GetValue(f)), f.Text)
+                                       seen.Add(f.Name & ": " & text)
+                                       f.DialogResult = answer(f, text)
                                    End If
                                Next
                            End Sub
