@@ -71,12 +71,12 @@ Public Class attachment_new
     Private Sub حذفاینضمیمهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delete_ToolStripMenuItem.Click
         If save_checker() = False Then Exit Sub
         Try
-            ThumbnailView1.Items.Remove(ThumbnailView1.FocusedItem)
             If ThumbnailView1.FocusedItem Is Nothing = True Then
                 MsgBox("کاربر گرامی: ضمیمه ای را که می خواهید حذف کنید انتخاب کنید", MsgBoxStyle.Information, "توجه")
                 Exit Sub
             End If
             Dim file_add As String = ThumbnailView1.FocusedItem.FilePath
+            ThumbnailView1.Items.Remove(ThumbnailView1.FocusedItem)
             If IO.File.Exists(file_add) Then
                 My.Computer.FileSystem.DeleteFile(file_add, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Else

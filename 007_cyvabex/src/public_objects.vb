@@ -275,7 +275,7 @@ Public Module public_objects
             zip_path = net_select("\data\base\zip_data\" & p_name & p_num & ".zip")
             If IO.File.Exists(zip_path) Then
                 zz.Close()
-                zz.Password = "<zip-password>"
+                zz.Password = "422422"
                 zz.OverwriteReadOnly = True
                 zz.CompressionLevel = C1.C1Zip.CompressionLevelEnum.DefaultCompression
                 zz.Open(zip_path)
@@ -339,7 +339,7 @@ Public Module public_objects
             zip_path = net_select("\data\base\zip_data\" & p_name & p_num & ".zip")
             If IO.File.Exists(zip_path) Then
                 zz.Close()
-                zz.Password = "<zip-password>"
+                zz.Password = "422422"
                 zz.OverwriteReadOnly = True
                 zz.CompressionLevel = C1.C1Zip.CompressionLevelEnum.DefaultCompression
                 zz.Open(zip_path)
@@ -410,7 +410,7 @@ Public Module public_objects
             zip_path = net_select("\data\base\zip_data\" & p_name & p_num & ".zip")
             If IO.File.Exists(zip_path) Then
                 zz.Close()
-                zz.Password = "<zip-password>"
+                zz.Password = "422422"
                 zz.OverwriteReadOnly = True
                 zz.CompressionLevel = C1.C1Zip.CompressionLevelEnum.DefaultCompression
                 zz.Open(zip_path)

@@ -1,4 +1,4 @@
-Public Class progress_form
+Public Class progress
 
     ''' <summary>
     ''' Processes queued window messages so the dialog can paint while loading.
