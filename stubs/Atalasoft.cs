@@ -95,7 +95,13 @@ namespace Atalasoft.Imaging.WinControls
     public class Thumbnail
     {
         internal readonly ListViewItem item;
-        internal Thumbnail(ListViewItem item, string filePath, string toolTip) { this.item = item; FilePath = filePath; ToolTip = toolTip ?? ""; item.Tag = this; item.ToolTipText = ToolTip; }
+        internal Thumbnail(ListViewItem item, string filePath, string toolTip) { this.item = item; FilePath = Native(filePath); ToolTip = toolTip ?? ""; item.Tag = this; item.ToolTipText = ToolTip; }
+
+        /// <summary>The file's path in this platform's form (a Windows-style path from the code becomes a Unix one here).</summary>
+        static string Native(string path)
+        {
+            return string.IsNullOrEmpty(path) || Path.DirectorySeparatorChar == '\\' ? path : path.Replace('\\', '/');
+        }
         public string Text { get { return item.Text; } set { item.Text = value; } }
         public string FilePath { get; }
         public string ToolTip { get; }
@@ -116,7 +122,8 @@ namespace Atalasoft.Imaging.WinControls
         public Thumbnail Add(string fileName, int imageIndex, string text, string toolTip)
         {
             Bitmap thumb;
-            using (var img = Image.FromFile(fileName)) thumb = new Bitmap(img, view.ThumbnailSize);
+            using (var stream = File.OpenRead(fileName))
+            using (var img = Image.FromStream(stream)) thumb = new Bitmap(img, view.ThumbnailSize);
             return Add(thumb, text, fileName, toolTip);
         }
 
