@@ -224,7 +224,7 @@ Public Module public_objects
     '================
     Public Function pic_text_writer(ByVal textt As String, ByVal pathh As String, ByVal xloc As Integer, ByVal yloc As Integer) As Bitmap
         ' Drawing errors are ignored, and the bitmap is returned with or without the text.
-        Dim PathImage As String = pathh
+        Dim PathImage As String = IO.Path.GetFullPath(pathh)
         Dim MyPic As New Bitmap(PathImage)
         Dim g As Graphics = Graphics.FromImage(MyPic)
         Try

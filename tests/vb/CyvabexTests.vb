@@ -88,7 +88,18 @@ Public Class CyvabexTests
         Using b = New Bitmap(items(0).FilePath)
             Assert.Equal(40, b.Width)
         End Using
+        Dim notes = Path.Combine(work, "notes.txt")
+        File.WriteAllText(notes, "یادداشت مشتری")
+        Add(again, notes, "متن")
+        Dim said = Answering(Sub() Click(again, "save_butt"))
+        Assert.True(said.Count = 0, String.Join(vbLf, said))
         again.Dispose()
+
+        Dim third = Open("t_case@1@true@پرونده@customer")
+        Assert.Equal(3, Thumbs(third).Items.Count)
+        Assert.Equal("متن", Thumbs(third).Items(2).Text)
+        Assert.Equal("یادداشت مشتری", File.ReadAllText(Thumbs(third).Items(2).ToolTip.Replace("\", "/")))
+        third.Dispose()
 
         Dim found = CType(Module_call("att_selectable_loader", "t_case", "1", "عکس"), Bitmap)
         Assert.Equal(40, found.Width)
