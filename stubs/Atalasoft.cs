@@ -72,7 +72,12 @@ namespace Atalasoft.Imaging.ImageProcessing.Transforms
     {
         readonly FlipDirection direction;
         public FlipCommand(FlipDirection direction) { this.direction = direction; }
-        internal override void Apply(Bitmap bitmap) { bitmap.RotateFlip(direction == FlipDirection.Horizontal ? RotateFlipType.RotateNoneFlipX : RotateFlipType.RotateNoneFlipY); }
+        /// <summary>Flips through a quarter turn and back: libgdiplus leaves a bitmap as it was on a flip with no rotation.</summary>
+        internal override void Apply(Bitmap bitmap)
+        {
+            bitmap.RotateFlip(direction == FlipDirection.Horizontal ? RotateFlipType.Rotate90FlipY : RotateFlipType.Rotate90FlipX);
+            bitmap.RotateFlip(RotateFlipType.Rotate270FlipNone);
+        }
     }
 }
 

@@ -292,8 +292,8 @@ Public Class pic_fullscreen
     Private Sub Button10_Click_1(sender As Object, e As EventArgs) Handles Button10.Click
         Dim _ImageEncoder As Atalasoft.Imaging.Codec.JpegEncoder = New Atalasoft.Imaging.Codec.JpegEncoder
         ' Printing goes through a JPEG copy written to disk rather than through the in-memory
-        ' image.
-        Dim save_path = major.pathh("\data\temp\thb\print_imagee.jpg")
+        ' image, under its full path (libgdiplus does not see backslash paths).
+        Dim save_path = IO.Path.GetFullPath(major.pathh("\data\temp\thb\print_imagee.jpg"))
         Try
             WorkspaceViewer1.Image.Save(save_path, _ImageEncoder, Nothing)
         Catch ex As Exception

@@ -9,7 +9,10 @@ Public Class CyvabexTests
 
     Public Sub New()
         Directory.CreateDirectory(work)
-        Using b As New Bitmap(40, 20)
+        ' Blue, with a red top-left quarter, so that a flip shows where that corner went.
+        Using b As New Bitmap(40, 20), g = Graphics.FromImage(b)
+            g.Clear(Color.Blue)
+            g.FillRectangle(Brushes.Red, 0, 0, 20, 10)
             b.Save(picture, Imaging.ImageFormat.Png)
         End Using
         Using b As New Bitmap(30, 30)
@@ -132,27 +135,42 @@ Public Class CyvabexTests
     End Sub
 
     <Fact>
-    Public Sub Enlarged_picture_rotates_flips_and_zooms()
+    Public Sub Enlarged_picture_flips_rotates_zooms_and_prints_through_the_preview()
         Saved("3").Dispose()
+        File.Delete(Path.Combine(Application.StartupPath, "data", "temp", "thb", "print_imagee.jpg"))
         Dim f = Open("t_case@3@true@پرونده@customer")
-        Dim sizes As New List(Of Size), zoom As String = ""
+        Dim red_corner As New List(Of Boolean), sizes As New List(Of Size), zoom As String = ""
+        Dim printed As Image = Nothing, ticks As Integer = 0
         Answering(Sub() Click(f, "Button10"),
                   Function(d, m)
+                      If d.Name = "pic_print_preview" Then
+                          printed = CType(Member(Of Stimulsoft.Report.StiReport)(d, "StiReport1").GetComponentByName("Image1"), Stimulsoft.Report.Components.StiImage).Image
+                          Return DialogResult.OK
+                      End If
                       If d.Name <> "pic_fullscreen" Then Return DialogResult.Cancel
+                      ticks += 1
+                      If ticks > 1 Then Return If(printed Is Nothing And ticks < 150, DialogResult.None, DialogResult.Cancel)
                       Dim viewer = Find(Of Atalasoft.Imaging.WinControls.WorkspaceViewer)(d, "WorkspaceViewer1")
-                      sizes.Add(New Size(viewer.Image.Width, viewer.Image.Height))
-                      Click(d, "Button1")
-                      sizes.Add(New Size(viewer.Image.Width, viewer.Image.Height))
+                      Dim red As Func(Of Integer, Integer, Boolean) = Function(x, y) viewer.Image.ToBitmap.GetPixel(x, y).R > 128
+                      red_corner.Add(red(0, 0))
                       Click(d, "Button5")
+                      red_corner.AddRange({red(0, 0), red(39, 0)})
                       Click(d, "Button6")
+                      red_corner.AddRange({red(39, 0), red(39, 19)})
+                      Click(d, "Button1")
                       sizes.Add(New Size(viewer.Image.Width, viewer.Image.Height))
                       Find(Of ComboBox)(d, "ComboBox1").SelectedIndex = 0
                       Click(d, "Button8")
                       zoom = Find(Of Label)(d, "zoom_Label1").Text
-                      Return DialogResult.Cancel
+                      ' Print (چاپ تصویر) opens the preview from this view; it is clicked once this answer returns.
+                      d.BeginInvoke(Sub() Click(d, "Button10"))
+                      Return DialogResult.None
                   End Function)
-        Assert.Equal({New Size(40, 20), New Size(20, 40), New Size(20, 40)}, sizes)
+        Assert.Equal({True, False, True, False, True}, red_corner)
+        Assert.Equal({New Size(20, 40)}, sizes)
         Assert.Equal("105 % ", zoom)
+        Assert.NotNull(printed)
+        Assert.True(f.Visible)
         f.Dispose()
     End Sub
 
@@ -194,11 +212,35 @@ Public Class CyvabexTests
         f.Dispose()
         f = Open("t_case@5@true@پرونده@customer")
         Assert.True(Find(Of Button)(f, "Button9").Enabled)
-        ' There is no scanner: the scan dialog ends as a cancelled scan, adding nothing.
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Scan_adds_the_scanned_page_which_is_saved_with_the_record()
+        File.Delete(Path.Combine(Application.StartupPath, "data", "base", "zip_data", "t_case6.zip"))
+        File.Delete(Path.Combine(Application.StartupPath, "data", "temp", "scaner_temp.jpg"))
+        Dim f = Open("t_case@6@true@پرونده@customer")
         Dim said = Answering(Sub() Click(f, "Button9"), DialogResult.Cancel)
         Assert.StartsWith("scanner_form:", said.Distinct.Single)
         Assert.Equal(0, Thumbs(f).Items.Count)
+
+        said = Answering(Sub() Click(f, "Button9"),
+                  Function(d, m)
+                      If d.Name <> "scanner_form" Then Return DialogResult.OK
+                      Buttons(d).First(Function(b) b.Text = "اسکن").PerformClick()
+                      Return d.DialogResult
+                  End Function)
+        Assert.True(Thumbs(f).Items.Count = 1, String.Join(vbLf, said))
+        said = Answering(Sub() Click(f, "save_butt"))
+        Assert.True(said.Count = 0, String.Join(vbLf, said))
         f.Dispose()
+
+        Dim again = Open("t_case@6@true@پرونده@customer")
+        Assert.Equal(1, Thumbs(again).Items.Count)
+        Using b = New Bitmap(Thumbs(again).Items(0).FilePath)
+            Assert.Equal(827, b.Width)
+        End Using
+        again.Dispose()
     End Sub
 
     <Fact>
