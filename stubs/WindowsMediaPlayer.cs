@@ -123,10 +123,15 @@ namespace AxWMPLib
             else SetState(WMPPlayState.wmppsStopped);
         }
 
+        /// <summary>
+        /// Raises PlayStateChange as the control's host does through COM: an exception from a handler goes back to the
+        /// player, not into the program, and the player goes on (after the last item it stops).
+        /// </summary>
         void SetState(WMPPlayState state)
         {
             playState = state;
-            PlayStateChange?.Invoke(this, new _WMPOCXEvents_PlayStateChangeEvent((int)state));
+            try { PlayStateChange?.Invoke(this, new _WMPOCXEvents_PlayStateChangeEvent((int)state)); }
+            catch (Exception) { }
         }
 
         protected override void Dispose(bool disposing)

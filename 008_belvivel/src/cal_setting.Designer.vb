@@ -131,7 +131,7 @@ Partial Class cal_setting
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.ClientSize = New System.Drawing.Size(350, 88)
+        Me.ClientSize = New System.Drawing.Size(350, 175)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.AxWindowsMediaPlayer1)
         Me.Controls.Add(Me.ComboBox2)

@@ -83,7 +83,14 @@ Public Class BelvivelTests
         ' Two plays ("2 بار") of each verse before the next.
         Assert.True(played.Where(Function(p) p = "113001.mp3").Count >= 2, String.Join(" ", played))
         Assert.True(played.IndexOf("113002.mp3") > played.LastIndexOf("113001.mp3"))
-        player.Ctlcontrols.stop()
+        ' It plays on to the last verse; when that ends the reader stays open.
+        until = Now.AddSeconds(20)
+        While Not (playlist.SelectedIndex = playlist.Items.Count - 1 AndAlso player.playState = WMPLib.WMPPlayState.wmppsStopped) AndAlso Now < until
+            Pump(50)
+        End While
+        Assert.Equal(WMPLib.WMPPlayState.wmppsStopped, player.playState)
+        Pump(300)
+        Assert.True(f.Visible AndAlso Not f.IsDisposed)
         f.Close()
     End Sub
 
@@ -133,6 +140,9 @@ Public Class BelvivelTests
     Public Sub Calendar_settings_list_the_cities_and_save_city_azan_switch_and_voice()
         Dim c As New belvivel.cal_setting
         c.Show()
+        For Each shown In {"CheckBox1", "Panel1"}
+            Assert.True(c.ClientRectangle.Contains(Find(Of Control)(c, shown).Bounds), shown)
+        Next
         Dim cities = Find(Of ComboBox)(c, "ComboBox2")
         Assert.Equal(6, cities.Items.Count)
         Assert.Equal(11, CInt(cities.SelectedValue))
