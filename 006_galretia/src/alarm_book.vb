@@ -27,6 +27,11 @@ Public Class alarm_book
         Try
 
             If Alarm_bookBindingSource.AllowNew Then
+                ' Every bound box and label is written into the row first, as EndEdit does on Windows
+                ' (Mono's writes only the boxes that were left, not the key or the user's labels).
+                For Each b As Binding In Alarm_bookBindingSource.CurrencyManager.Bindings
+                    b.WriteValue()
+                Next
                 Alarm_bookBindingSource.EndEdit()
                 ' GetChanges returns Nothing when nothing is pending, which skips the database
                 ' call.

@@ -228,7 +228,8 @@ Partial Public Class master
             End If
 
             bs.AllowNew = True
-            bs.AddNew()
+            ' The new row is made current, as AddNew does on Windows (Mono's leaves the position as it was).
+            bs.Position = bs.IndexOf(bs.AddNew())
             ' The key is written after AddNew so that it goes into the new current row and not the
             ' one that was current before.
             tb.Text = tb.Tag

@@ -166,13 +166,18 @@ Public Class GalretiaJobsTests
         ' With no dongle the licence check keeps "new" from adding a row, as the code says.
         Run(f, "f2ToolStripButton4_Click", f, EventArgs.Empty)
         Assert.Equal(3, grid.Rows.Count)
-        ' Behind the check: a new row in the table behind the binding source (where newbutt's AddNew would put it
-        ' with a licence), saved by the form's save through the adapter.
+        ' Behind the check: newbutt's new current row and its key; then New's own steps put today's date and the
+        ' user in, the user types the time and subject, and Save writes them all into a row of its own.
         Dim bs = Member(Of BindingSource)(f, "Alarm_bookBindingSource")
         bs.AllowNew = True
-        Member(Of galretia.cyvoro)(f, "Cyvoro").alarm_book.Addalarm_bookRow(1099, "1405/09/24", "16:00", "آزمون", "کاربر", 1, "no")
+        bs.Position = bs.IndexOf(bs.AddNew())
+        Find(Of TextBox)(f, "NumTextBox").Text = "1099"
+        Run(f, "f2ToolStripButton4_Click", f, EventArgs.Empty)
+        Find(Of MaskedTextBox)(f, "MaskedTextBox14").Text = "16:00"
+        Find(Of TextBox)(f, "SubjectTextBox").Text = "آزمون"
         Dim saved = Answering(Sub() Run(f, "f5ToolStripButton2_Click", f, EventArgs.Empty))
-        Assert.True("آزمون" = CStr(Scalar("SELECT subject FROM alarm_book WHERE num = 1099")), String.Join(" | ", saved))
+        Assert.True("آزمون 16:00 1405/09/24 1" = CStr(Scalar("SELECT subject || ' ' || [time] || ' ' || [date] || ' ' || user_code FROM alarm_book WHERE num = 1099")), String.Join(" | ", saved))
+        Assert.Equal("جلسه با مشتری", Scalar("SELECT subject FROM alarm_book WHERE num = 1001"))
         Click(f, "Button1")
         Assert.Equal(3, grid.Rows.Count)
 
@@ -191,6 +196,16 @@ Public Class GalretiaJobsTests
         mask.Text = "1405/09/25"
         Assert.Equal("1405/09/25", mask.Text)
         f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Reminder_lists_todays_appointments_of_the_logged_in_user_only()
+        Sql("DELETE FROM alarm_book WHERE num = 1099")
+        Dim f As New galretia.alarm_shower
+        f.Show()
+        Dim rows = Find(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow)
+        Assert.Equal({"09:30 جلسه با مشتری", "14:00 تماس با بانک"}, rows.Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value))
+        f.Close()
     End Sub
 
     <Fact>
@@ -235,15 +250,18 @@ Public Class GalretiaJobsTests
         Dim f As New galretia.bak_upper_return
         f.Show()
         Find(Of TextBox)(f, "TextBox2").Text = good
-        Answering(Sub()
-                      Click(f, "start_butt")
-                      Dim until As Date = Now.AddSeconds(10)
-                      While Not File.Exists(major.pathh("\data\t_restored.txt")) AndAlso Now < until
-                          Pump(50)
-                      End While
-                      Pump(300)
-                  End Sub)
+        ' A backup is a zip with the extension of forms_stt.mdf (.bak): read as a zip, it gets its name back when done.
+        Dim done = Answering(Sub()
+                                 Click(f, "start_butt")
+                                 Dim until As Date = Now.AddSeconds(10)
+                                 While Not File.Exists(good) AndAlso Now < until
+                                     Pump(50)
+                                 End While
+                                 Pump(300)
+                             End Sub)
         Assert.Equal("بازگردانی شد", File.ReadAllText(major.pathh("\data\t_restored.txt")))
+        Assert.True(File.Exists(good), String.Join(vbLf, done))
+        Assert.Contains(done, Function(s) s.Contains("با موفقیت"))
         f.Close()
 
         Dim bad As String = Path.Combine(dir, "bad.bak")
