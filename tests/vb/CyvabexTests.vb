@@ -224,10 +224,12 @@ Public Class CyvabexTests
         Assert.StartsWith("scanner_form:", said.Distinct.Single)
         Assert.Equal(0, Thumbs(f).Items.Count)
 
+        Dim scanning As Boolean = False
         said = Answering(Sub() Click(f, "Button9"),
                   Function(d, m)
                       If d.Name <> "scanner_form" Then Return DialogResult.OK
-                      Buttons(d).First(Function(b) b.Text = "اسکن").PerformClick()
+                      If Not scanning Then d.BeginInvoke(Sub() Buttons(d).First(Function(b) b.Text = "اسکن").PerformClick())
+                      scanning = True
                       Return d.DialogResult
                   End Function)
         Assert.True(Thumbs(f).Items.Count = 1, String.Join(vbLf, said))

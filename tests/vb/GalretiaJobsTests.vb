@@ -181,17 +181,26 @@ Public Class GalretiaJobsTests
         Click(f, "Button1")
         Assert.Equal(3, grid.Rows.Count)
 
-        Dim title As String = "", spec() As String = Nothing
+        ' Print (F7): print_select shows the list's rows and lays them out on the list report under the list's title.
+        Dim dialog As Form = Nothing, shown As Integer
         Dim said = Answering(Sub() Run(f, "f7ToolStripDropDownButton1_Click", f, EventArgs.Empty),
                              Function(d, m)
-                                 title = Find(Of Label)(d, "Label1").Text
-                                 spec = CStr(d.Tag).Split("@"c)
-                                 Return DialogResult.Cancel
+                                 If d.Name <> "print_select" Then Return DialogResult.OK
+                                 If dialog Is Nothing Then
+                                     dialog = d
+                                     shown = Find(Of DataGridView)(d, "DataGridView1").Rows.Count
+                                     d.BeginInvoke(Sub() Find(Of Button)(d, "Button1").PerformClick())
+                                 End If
+                                 Return d.DialogResult
                              End Function)
-        Assert.StartsWith("print_select:", said.Single)
-        Assert.Equal("لیست قرار ها", title)
-        Assert.Equal({"p", "true", "vch_2012_1"}, spec.Skip(4))
-        Assert.Contains("آزمون", File.ReadAllText(major.pathh("\data\base\grid_layout\grid_temp.tmp")))
+        Assert.Equal({"print_select: چاپ گزارش"}, said.Distinct)
+        Assert.Equal(3, shown)
+        Dim report = Member(Of Stimulsoft.Report.StiReport)(dialog, "StiReport1")
+        Dim data As DataTable = report.DataSources.Find(Function(x) x.Name = "alarm_book").Table
+        Assert.Equal({"جلسه با مشتری", "تماس با بانک", "آزمون"}, data.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("subject"))))
+        Assert.Equal("لیست قرار ها", CType(report.GetComponentByName("title"), Stimulsoft.Report.Components.StiText).Text.ToString)
+        Assert.Equal("alarm_book", CType(report.GetComponentByName("dbb"), Stimulsoft.Report.Components.StiDataBand).DataSourceName)
+        Assert.Equal("{alarm_book.num}", CType(report.GetComponentByName("cell1"), Stimulsoft.Report.Components.StiText).Text.ToString)
         Dim mask = Find(Of MaskedTextBox)(f, "MaskedTextBox1")
         mask.Text = "1405/09/25"
         Assert.Equal("1405/09/25", mask.Text)
@@ -226,6 +235,20 @@ Public Class GalretiaJobsTests
         Find(Of ComboBox)(f, "ComboBox1").SelectedIndex = 0
         Click(f, "Button1")
         Assert.True(grid.Rows.Count >= 3)
+        ' Print (F8): the report's lines are the search's dates.
+        Dim dialog As Form = Nothing
+        Dim said = Answering(Sub() Click(f, "Button2"),
+                             Function(d, m)
+                                 If d.Name <> "print_select" Then Return DialogResult.OK
+                                 If dialog Is Nothing Then
+                                     dialog = d
+                                     d.BeginInvoke(Sub() Find(Of Button)(d, "Button1").PerformClick())
+                                 End If
+                                 Return d.DialogResult
+                             End Function)
+        Assert.Equal({"print_select: چاپ گزارش"}, said.Distinct)
+        Dim start_line = Member(Of Stimulsoft.Report.StiReport)(dialog, "StiReport1").GetComponentByName("start_date")
+        Assert.Equal("از تاریخ: " & Find(Of MaskedTextBox)(f, "from_date").Text, CType(start_line, Stimulsoft.Report.Components.StiText).Text.ToString)
         Dim width As Integer = grid.Columns("log_date").Width + 30
         grid.Columns("log_date").Width = width
         Answering(Sub() f.Close())
