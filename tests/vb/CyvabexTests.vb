@@ -148,9 +148,11 @@ Public Class CyvabexTests
                           Return DialogResult.OK
                       End If
                       If d.Name <> "pic_fullscreen" Then Return DialogResult.Cancel
+                      Dim viewer = Find(Of Atalasoft.Imaging.WinControls.WorkspaceViewer)(d, "WorkspaceViewer1")
+                      ' A tick can come while the view still loads (its progress form lets messages run): wait for the picture.
+                      If ticks = 0 AndAlso viewer.Image Is Nothing Then Return DialogResult.None
                       ticks += 1
                       If ticks > 1 Then Return If(printed Is Nothing And ticks < 150, DialogResult.None, DialogResult.Cancel)
-                      Dim viewer = Find(Of Atalasoft.Imaging.WinControls.WorkspaceViewer)(d, "WorkspaceViewer1")
                       Dim red As Func(Of Integer, Integer, Boolean) = Function(x, y) viewer.Image.ToBitmap.GetPixel(x, y).R > 128
                       red_corner.Add(red(0, 0))
                       Click(d, "Button5")
