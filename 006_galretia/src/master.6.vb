@@ -65,13 +65,12 @@ Partial Public Class master
                 ini_reader.Write(grid_num, "col_" & i.ToString & "_column_name", col_name)
             Next
             Dim cf As New DataGridViewColumn
-            cf = dg.Columns.GetFirstColumn(DataGridViewElementStates.None, DataGridViewElementStates.None)
-            ' GetFirstColumn and GetNextColumn walk the columns in display order, so col_index_N
-            ' holds the name shown at position N. With no columns, cf is Nothing here and the
-            ' write throws into the Catch.
+            cf = dg.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(c) c.DisplayIndex = 0)
+            ' Each column is taken by its DisplayIndex, so col_index_N holds the name shown at
+            ' position N. With no columns, cf is Nothing here and the write throws into the Catch.
             ini_reader.Write(grid_num, "col_index_0", cf.DataPropertyName)
             For i As Integer = 1 To dg.Columns.Count - 1
-                cf = dg.Columns.GetNextColumn(cf, DataGridViewElementStates.None, DataGridViewElementStates.None)
+                cf = dg.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DisplayIndex = i)
                 ini_reader.Write(grid_num, "col_index_" & i.ToString, cf.DataPropertyName)
             Next
             If save_all_setting = True Then
@@ -144,6 +143,9 @@ Partial Public Class master
                 ' Positions are assigned in ascending order, so moving a column to i never shifts
                 ' the columns already placed at 0 to i-1.
                 dg.Columns(col_name).DisplayIndex = i
+                ' Mono only re-sorts the columns by DisplayIndex and orders the tie its own way, which
+                ' can leave this column just after the one at i; that one is moved on past it.
+                If dg.Columns(col_name).DisplayIndex <> i Then dg.Columns.Cast(Of DataGridViewColumn).First(Function(col) col.DisplayIndex = i).DisplayIndex = i + 2
             Next
 
             If load_all_setting = True Then

@@ -260,6 +260,27 @@ Public Class GalretiaJobsTests
     End Sub
 
     <Fact>
+    Public Sub Closing_the_action_log_keeps_its_column_order_with_no_message()
+        File.WriteAllText(major.pathh("\data\base\grid_layout\gl_log_list_rep.xml"), "[log_list_rep_stt]" & vbLf & "col_count=0" & vbLf)
+        Dim f As New galretia.log_list_rep
+        f.Show()
+        Find(Of CheckBox)(f, "CheckBox1").Checked = True
+        Click(f, "Button1")
+        Dim grid = Find(Of DataGridView)(f, "DataGridView2")
+        grid.Columns("c_time").DisplayIndex = 1
+        Dim shown As String() = grid.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.Name).ToArray
+        Assert.NotEqual(8, Array.IndexOf(shown, "c_time"))
+        Assert.Empty(Answering(Sub() f.Close()))
+        Dim ini As New galretia.ini_reader.IniReader(major.pathh("\data\base\grid_layout\gl_log_list_rep.xml"))
+        Assert.Equal(shown, Enumerable.Range(0, shown.Length).Select(Function(i) ini.ReadString("log_list_rep_stt", "col_index_" & i)).ToArray)
+
+        Dim again As New galretia.log_list_rep
+        again.Show()
+        Assert.Equal(shown, Find(Of DataGridView)(again, "DataGridView2").Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.Name).ToArray)
+        Answering(Sub() again.Close())
+    End Sub
+
+    <Fact>
     Public Sub Backup_restore_extracts_into_the_program_folder_and_refuses_entries_that_leave_it()
         Dim dir As String = Path.Combine(Path.GetTempPath, "t_backup")
         If Directory.Exists(dir) Then Directory.Delete(dir, True)

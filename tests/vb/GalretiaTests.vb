@@ -72,9 +72,7 @@ Public Class GalretiaTests
         dg.Columns("title").Width = 150
         dg.Columns("price").Visible = False
         File.WriteAllText(major.pathh("\data\base\grid_layout\gl_t_grid.xml"), "")
-        ' Under Mono, DataGridViewColumnCollection.GetFirstColumn returns Nothing, so the display-order step of the
-        ' saver reports an error after the widths and visibility are written: its message boxes are answered here.
-        Answering(Sub() major.grid_sett_saver(dg, "t_grid"))
+        Assert.Empty(Answering(Sub() major.grid_sett_saver(dg, "t_grid")))
 
         dg.Columns("title").Width = 60
         dg.Columns("price").Visible = True
