@@ -1,5 +1,6 @@
 ''' <summary>
-''' Opens a form of galretia or font_installer_ns by its name, as the suite's programs open them:
+''' Opens a form of galretia or font_installer_ns by its name, as the suite's programs open them, after the suite's
+''' login (master.main_load_lite) has written the session:
 ''' form_opener.exe galretia.alarm_book   or   form_opener.exe font_installer_ns.jkhtvb
 ''' </summary>
 Module Program
@@ -16,6 +17,8 @@ Module Program
             Console.WriteLine("no form named " & args(0))
             Return
         End If
-        Application.Run(CType(Activator.CreateInstance(t), Form))
+        Dim major As New galretia.master
+        Dim main As Form = CType(Activator.CreateInstance(t), Form)
+        If major.main_load_lite(main, New Label, New Label, New Label) Then Application.Run(main)
     End Sub
 End Module
