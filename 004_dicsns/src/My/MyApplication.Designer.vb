@@ -59,6 +59,9 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             SelectMainForm()
+            If Me.MainForm Is Nothing Then
+                Environment.Exit(0)
+            End If
         End Sub
 
     End Class
