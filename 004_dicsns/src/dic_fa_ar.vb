@@ -130,6 +130,7 @@ Public Class dic_fa_ar
         Dim word As String = ""
         Dim mean As String = ""
         Call master.show_hide_progress(1)
+        Try
 
         If columnIndex = 2 Then
             Dim firstShown As Integer = 0
@@ -146,6 +147,8 @@ Public Class dic_fa_ar
                 RichTextBox1.Text = word
                 RichTextBox2.Text = mean
                 Dim ii As Integer = Me.S0TableAdapter.Insert(first_shown_number, word, "", mean, master.current_date_read, Format(Now(), "HH:mm"), "", "", "", "", "", "", "", master.current_user_read(), CInt(master.current_user_code_read()), master.current_date_read(), Format((Now()), "HH:mm:ss"), master.sett_reader2(8), CInt(Val(master.sett_reader2(7))), "آماده حفظ", 0, RichTextBox1.Rtf, RichTextBox2.Rtf, "")
+                RichTextBox1.Dispose()
+                RichTextBox2.Dispose()
 
                 If ii > 0 Then
 
@@ -159,6 +162,9 @@ Public Class dic_fa_ar
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         Call master.show_hide_progress(2)
     End Sub
 
@@ -190,7 +196,7 @@ Public Class dic_fa_ar
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         Call master.show_hide_progress(2)
     End Sub
@@ -239,6 +245,8 @@ Public Class dic_fa_ar
                     ' "HH:mm" and the current time uses "HH:mm:ss", for example 14:05 and
                     ' 14:05:09.
                     Dim ii As Integer = Me.S0TableAdapter.Insert(first_shown_number, word, "", mean, master.current_date_read, Format(Now(), "HH:mm"), "", "", "", "", "", "", "", master.current_user_read(), CInt(master.current_user_code_read()), master.current_date_read(), Format((Now()), "HH:mm:ss"), master.sett_reader2(8), CInt(Val(master.sett_reader2(7))), "آماده حفظ", 0, RichTextBox1.Rtf, RichTextBox2.Rtf, "")
+                    RichTextBox1.Dispose()
+                    RichTextBox2.Dispose()
 
                     If ii > 0 Then
 
@@ -257,7 +265,7 @@ Public Class dic_fa_ar
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         Call master.show_hide_progress(2)
     End Sub
@@ -323,6 +331,8 @@ Public Class dic_fa_ar
                     RichTextBox1.Text = word
                     RichTextBox2.Text = mean
                     Dim ii As Integer = Me.S0TableAdapter.Insert(first_shown_number, word, "", mean, master.current_date_read, Format(Now(), "HH:mm"), "", "", "", "", "", "", "", master.current_user_read(), CInt(master.current_user_code_read()), master.current_date_read(), Format((Now()), "HH:mm:ss"), master.sett_reader2(8), CInt(Val(master.sett_reader2(7))), "آماده حفظ", 0, RichTextBox1.Rtf, RichTextBox2.Rtf, "")
+                    RichTextBox1.Dispose()
+                    RichTextBox2.Dispose()
 
                     If ii > 0 Then
 
@@ -336,7 +346,7 @@ Public Class dic_fa_ar
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         Call master.show_hide_progress(2)
     End Sub
@@ -385,7 +395,7 @@ Public Class dic_fa_ar
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         Call master.show_hide_progress(2)
