@@ -142,6 +142,7 @@ Public Class dic_fa_en
         Dim farsi_M As String = ""
         Dim eng_m As String = ""
         show_hide_progress(1)
+        Try
         Dim n_a As Integer
         ' max_num is Nothing while the card table is empty, so the first card gets number 1. If it
         ' returns 41, the new card is number 42.
@@ -175,6 +176,8 @@ Public Class dic_fa_en
                 ' below, so new cards appear in the full list. The RichTextBoxes only turn the
                 ' plain text into RTF for the two RTF columns.
                 Dim res As Integer = S0TableAdapter.Insert(n_a, eng_m, "", farsi_m, current_date_read(), Format(Now(), "HH:mm"), "", "", "", "", "", "", "", current_user_read, current_user_code_read, current_date_read, Format(Now, "HH:mm:ss"), sett_reader2(8), sett_reader2(7), "آماده حفظ", 0, eng_rich.Rtf, fa_rich.Rtf, "")
+                eng_rich.Dispose()
+                fa_rich.Dispose()
 
                 If res > 0 Then
                     Me.DataGridViewX3.Rows.Add()
@@ -191,6 +194,9 @@ Public Class dic_fa_en
             End If
 
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         show_hide_progress(2)
 
     End Sub
@@ -224,7 +230,7 @@ Public Class dic_fa_en
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -273,6 +279,8 @@ Public Class dic_fa_en
                     fa_rich.Text = farsi_m
 
                     Dim res As Integer = S0TableAdapter.Insert(n_a, eng_m, "", farsi_m, current_date_read(), Format(Now(), "HH:mm"), "", "", "", "", "", "", "", current_user_read, current_user_code_read, current_date_read, Format(Now, "HH:mm:ss"), sett_reader2(8), sett_reader2(7), "آماده حفظ", 0, eng_rich.Rtf, fa_rich.Rtf, "")
+                    eng_rich.Dispose()
+                    fa_rich.Dispose()
 
                     If res > 0 Then
                         Me.DataGridViewX3.Rows.Add()
@@ -288,7 +296,7 @@ Public Class dic_fa_en
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -355,6 +363,8 @@ Public Class dic_fa_en
                     fa_rich.Text = farsi_m
 
                     Dim res As Integer = S0TableAdapter.Insert(n_a, eng_m, "", farsi_m, current_date_read(), Format(Now(), "HH:mm"), "", "", "", "", "", "", "", current_user_read, current_user_code_read, current_date_read, Format(Now, "HH:mm:ss"), sett_reader2(8), sett_reader2(7), "آماده حفظ", 0, eng_rich.Rtf, fa_rich.Rtf, "")
+                    eng_rich.Dispose()
+                    fa_rich.Dispose()
 
                     If res > 0 Then
                         Me.DataGridViewX3.Rows.Add()
@@ -370,7 +380,7 @@ Public Class dic_fa_en
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -418,7 +428,7 @@ Public Class dic_fa_en
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
