@@ -163,6 +163,7 @@ Public Class dic_fa_en_complete
         Dim tmp_str1 As String = ""
         Dim tmp_str2 As String = ""
         master.show_hide_progress(1)
+        Try
         ' Only a click in column 2 adds a card.
         If curent_col = 2 Then
             ' The new card number is one past the current highest, read before the insert. For
@@ -184,6 +185,8 @@ Public Class dic_fa_en_complete
                 ' The card is stored with status code 0. The list of all cards is filled with
                 ' status code 0, so a new card shows up there after a refill.
                 Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, CType(rt1.Rtf, String), CType(rt2.Rtf, String), "")
+                rt1.Dispose()
+                rt2.Dispose()
 
                 ' Only cards the database accepted are mirrored into the recent-cards grid.
                 If q > 0 Then
@@ -205,6 +208,9 @@ Public Class dic_fa_en_complete
 
 
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
         master.show_hide_progress(2)
     End Sub
@@ -233,7 +239,7 @@ Public Class dic_fa_en_complete
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         ' This call sits after the Try block, so it runs even when the delete fails.
         master.show_hide_progress(2)
@@ -273,6 +279,8 @@ Public Class dic_fa_en_complete
                     rt2.Text = tmp_str2
 
                     Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, CType(rt1.Rtf, String), CType(rt2.Rtf, String), "")
+                    rt1.Dispose()
+                    rt2.Dispose()
 
                     If q > 0 Then
                         Dim zn As Integer = num
@@ -290,7 +298,7 @@ Public Class dic_fa_en_complete
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
         Exit Sub
@@ -360,6 +368,8 @@ Public Class dic_fa_en_complete
                     rt2.Text = tmp_str2
 
                     Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, CType(rt1.Rtf, String), CType(rt2.Rtf, String), "")
+                    rt1.Dispose()
+                    rt2.Dispose()
 
                     If q > 0 Then
                         Dim zn As Integer = num
@@ -377,7 +387,7 @@ Public Class dic_fa_en_complete
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
         Exit Sub
@@ -428,7 +438,7 @@ Public Class dic_fa_en_complete
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
 
