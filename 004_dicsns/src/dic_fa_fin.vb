@@ -139,6 +139,7 @@ Public Class dic_fa_fin
         Dim Temp_rtb1 As Windows.Forms.RichTextBox
         Dim Temp_rtb2 As Windows.Forms.RichTextBox
         master.show_hide_progress(1)
+        Try
 
         If column = 2 Then
 
@@ -168,6 +169,9 @@ Public Class dic_fa_fin
                                                , Val(sett_reader2(7)), "آماده حفظ", 0, Temp_rtb1.Rtf, Temp_rtb2.Rtf, "")
 
 
+                Temp_rtb1.Dispose()
+                Temp_rtb2.Dispose()
+
                 ' The session grid gets a row only after the database reports an inserted row, so
                 ' the two stay in step.
                 If f1 > 0 Then
@@ -184,6 +188,9 @@ Public Class dic_fa_fin
 
             End If
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         master.show_hide_progress(2)
     End Sub
 
@@ -213,7 +220,7 @@ Public Class dic_fa_fin
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -257,6 +264,8 @@ Public Class dic_fa_fin
                                                    , "", "", "", master.current_user_read() _
                                                    , current_user_code_read(), current_date_read(), Format(Now, "HH:mm:ss"), sett_reader2(8) _
                                                    , Val(sett_reader2(7)), "آماده حفظ", 0, Temp_rtb1.Rtf, Temp_rtb2.Rtf, "")
+                    Temp_rtb1.Dispose()
+                    Temp_rtb2.Dispose()
 
 
                     If f1 > 0 Then
@@ -272,7 +281,7 @@ Public Class dic_fa_fin
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -340,6 +349,8 @@ Public Class dic_fa_fin
                                                    , "", "", "", master.current_user_read() _
                                                    , current_user_code_read(), current_date_read(), Format(Now, "HH:mm:ss"), sett_reader2(8) _
                                                    , Val(sett_reader2(7)), "آماده حفظ", 0, Temp_rtb1.Rtf, Temp_rtb2.Rtf, "")
+                    Temp_rtb1.Dispose()
+                    Temp_rtb2.Dispose()
 
 
                     If f1 > 0 Then
@@ -355,7 +366,7 @@ Public Class dic_fa_fin
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -406,7 +417,7 @@ Public Class dic_fa_fin
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
