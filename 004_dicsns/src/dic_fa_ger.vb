@@ -113,6 +113,7 @@ Public Class dic_fa_ger
         Dim word_arabi_save$ = ""
         Dim word_farsi_save$ = ""
         show_hide_progress(1)
+        Try
         If i = 2 Then
             Dim max_num As Integer? = S0TableAdapter.max_num()
             Dim max_number As Integer = max_num.GetValueOrDefault() + 1
@@ -126,6 +127,8 @@ Public Class dic_fa_ger
                 word_farsi_rtb.Text = word_farsi_save
 
                 Dim res As Integer = (S0TableAdapter.Insert(max_number, word_arabi_save, "", word_farsi_save, current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", current_user_read, CInt(current_user_code_read), current_date_read, Format(Now, "HH:mm:ss"), sett_reader2(8), Val(sett_reader2(7)), "آماده حفظ", 0, word_arabi_rtb.Rtf, word_farsi_rtb.Rtf, ""))
+                word_arabi_rtb.Dispose()
+                word_farsi_rtb.Dispose()
                 If res > 0 Then
                     DataGridViewX3.Rows.Add()
                     Dim view_id As Integer = max_number
@@ -141,6 +144,9 @@ Public Class dic_fa_ger
             End If
 
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         show_hide_progress(2)
     End Sub
 
@@ -170,6 +176,7 @@ Public Class dic_fa_ger
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -210,6 +217,8 @@ Public Class dic_fa_ger
                     ' The RichTextBox only converts the plain text into RTF for the two RTF
                     ' columns. It is never shown.
                     Dim res As Integer = (S0TableAdapter.Insert(max_number, word_arabi_save, "", word_farsi_save, current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", current_user_read, CInt(current_user_code_read), current_date_read, Format(Now, "HH:mm:ss"), sett_reader2(8), Val(sett_reader2(7)), "آماده حفظ", 0, word_arabi_rtb.Rtf, word_farsi_rtb.Rtf, ""))
+                    word_arabi_rtb.Dispose()
+                    word_farsi_rtb.Dispose()
                     If res > 0 Then
                         DataGridViewX3.Rows.Add()
                         Dim view_id As Integer = max_number
@@ -225,6 +234,7 @@ Public Class dic_fa_ger
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
 
@@ -285,6 +295,8 @@ Public Class dic_fa_ger
                     word_farsi_rtb.Text = word_farsi_save
 
                     Dim res As Integer = (S0TableAdapter.Insert(max_number, word_arabi_save, "", word_farsi_save, current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", current_user_read, CInt(current_user_code_read), current_date_read, Format(Now, "HH:mm:ss"), sett_reader2(8), Val(sett_reader2(7)), "آماده حفظ", 0, word_arabi_rtb.Rtf, word_farsi_rtb.Rtf, ""))
+                    word_arabi_rtb.Dispose()
+                    word_farsi_rtb.Dispose()
                     If res > 0 Then
                         DataGridViewX3.Rows.Add()
                         Dim view_id As Integer = max_number
@@ -300,6 +312,7 @@ Public Class dic_fa_ger
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -348,6 +361,7 @@ Public Class dic_fa_ger
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
