@@ -129,6 +129,7 @@ Public Class dic_fa_swe
         Dim added_status As Integer
         Dim count_rows As Integer
         show_hide_progress(1)
+        Try
         If colIndex = 2 Then
             maximum_num = S0TableAdapter.max_num.GetValueOrDefault + 1
             If colIndex > -1 And rowIndex > -1 Then
@@ -143,6 +144,8 @@ Public Class dic_fa_swe
                                                      current_user_read, CType(current_user_code_read, Integer?), current_date_read, Format(Now, "HH:mm:ss"), _
                                                      sett_reader2(8), CType(Val(sett_reader2(7)), Integer?), "آماده حفظ", 0, _
                                                      rtb1.Rtf, rtb2.Rtf, "")
+                rtb1.Dispose()
+                rtb2.Dispose()
 
                 If added_status > 0 Then
                     DataGridViewX3.Rows.Add()
@@ -155,6 +158,9 @@ Public Class dic_fa_swe
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         show_hide_progress(2)
     End Sub
 
@@ -181,7 +187,7 @@ Public Class dic_fa_swe
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -224,6 +230,8 @@ Public Class dic_fa_swe
                                                          current_user_read, CType(current_user_code_read, Integer?), current_date_read, Format(Now, "HH:mm:ss"), _
                                                          sett_reader2(8), CType(Val(sett_reader2(7)), Integer?), "آماده حفظ", 0, _
                                                          rtb1.Rtf, rtb2.Rtf, "")
+                    rtb1.Dispose()
+                    rtb2.Dispose()
 
                     ' Insert returns the number of rows affected. The card appears in the
                     ' recent-cards grid only if the insert succeeded.
@@ -242,7 +250,7 @@ Public Class dic_fa_swe
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         show_hide_progress(2)
@@ -304,6 +312,8 @@ Public Class dic_fa_swe
                                                          current_user_read, CType(current_user_code_read, Integer?), current_date_read, Format(Now, "HH:mm:ss"), _
                                                          sett_reader2(8), CType(Val(sett_reader2(7)), Integer?), "آماده حفظ", 0, _
                                                          rtb1.Rtf, rtb2.Rtf, "")
+                    rtb1.Dispose()
+                    rtb2.Dispose()
                     If added_status > 0 Then
                         DataGridViewX3.Rows.Add()
                         Dim count_rows As Integer = maximum_num
@@ -317,7 +327,7 @@ Public Class dic_fa_swe
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         show_hide_progress(2)
@@ -364,7 +374,7 @@ Public Class dic_fa_swe
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
