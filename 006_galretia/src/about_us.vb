@@ -58,7 +58,7 @@ Public Class about_us
             version(2) = My.Application.Info.Version.Build.ToString
             version(3) = My.Application.Info.Version.MinorRevision.ToString
 
-            Me.product_version.Text = version(0) & "." & version(1) & "." & version(2) & "." & version(3) & "." & version(4)
+            Me.product_version.Text = version(0) & "." & version(1) & "." & version(2) & "." & version(3)
 
         Catch ex As Exception
             Me.Label8.Text = "Not Found"
