@@ -59,21 +59,21 @@ Public Class alarm_book
     End Sub
 
     ''' <summary>
-    ''' KeyPreview is on, so these keys reach the form first. They call the handlers directly, even
-    ''' while the matching toolbar button is disabled.
+    ''' KeyPreview is on, so these keys reach the form first. They call the handlers directly; F2 to
+    ''' F6 act only while the matching toolbar button is enabled.
     ''' </summary>
     Private Sub alarm_book_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
-                f2ToolStripButton4_Click(sender, e)
+                If new_button.Enabled Then f2ToolStripButton4_Click(sender, e)
             Case Keys.F3
-                f3ToolStripButton1_Click(sender, e)
+                If edit_button.Enabled Then f3ToolStripButton1_Click(sender, e)
             Case Keys.F4
-                f4ToolStripButton1_Click(sender, e)
+                If delete_butt.Enabled Then f4ToolStripButton1_Click(sender, e)
             Case Keys.F5
-                f5ToolStripButton2_Click(sender, e)
+                If save_button.Enabled Then f5ToolStripButton2_Click(sender, e)
             Case Keys.F6
-                f6ToolStripButton3_Click(sender, e)
+                If cancel_button.Enabled Then f6ToolStripButton3_Click(sender, e)
             Case Keys.F7
                 f7ToolStripDropDownButton1_Click(sender, e)
             Case Keys.Escape
@@ -86,11 +86,11 @@ Public Class alarm_book
     Private Sub alarm_book_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             major.user_info4(Operator_name, Operator_num, Label1, Label2)
-            ' Val turns non-numeric text such as "-" into 0. Any failure is swallowed and leaves
+            ' Val turns non-numeric text such as "-" into 0. Any failure is reported and leaves
             ' the grid as it was.
             Alarm_bookTableAdapter.FillBy_load(Cyvoro.alarm_book, Label1.Text, CInt(Val(Operator_num.Text)))
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
     End Sub
 
@@ -123,7 +123,7 @@ Public Class alarm_book
             major.user_info4(Operator_name, Operator_num, Label1, Label2)
             Alarm_bookTableAdapter.FillBy_load(Cyvoro.alarm_book, Label1.Text, CInt(Val(Operator_num.Text)))
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
 
     End Sub
@@ -134,7 +134,7 @@ Public Class alarm_book
             Alarm_bookTableAdapter.FillBy_user_all(Cyvoro.alarm_book, CInt(Val(Operator_num.Text)))
 
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
     End Sub
     Private Sub f7ToolStripDropDownButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButton1.Click
