@@ -61,6 +61,7 @@ Public Class bak_upper_return
             Else
                 Me.start_butt.Enabled = True
                 Me.Panel1.Hide()
+                restore_name()
                 MsgBox("در مسیر انتخاب شده فایل پشتیبان وجود ندارد", MsgBoxStyle.Information, "هشدار")
                 Exit Sub
             End If
@@ -69,6 +70,7 @@ Public Class bak_upper_return
         Catch ex As Exception
             major.msg(ex.ToString)
             aa.Close()
+            restore_name()
             Me.start_butt.Enabled = True
             Me.Panel1.Hide()
 
@@ -105,6 +107,13 @@ Public Class bak_upper_return
 
         Return ""
     End Function
+
+    Private Sub restore_name()
+        Dim zipped As String = System.IO.Path.ChangeExtension(Me.TextBox2.Text, ".zip")
+        If My.Computer.FileSystem.FileExists(zipped) AndAlso Not My.Computer.FileSystem.FileExists(Me.TextBox2.Text) Then
+            My.Computer.FileSystem.RenameFile(zipped, System.IO.Path.ChangeExtension(System.IO.Path.GetFileName(TextBox2.Text), major.backup_extention_read()))
+        End If
+    End Sub
 
     ''' <summary>
     ''' Resolves each entry against the folder and rejects any that lands outside it. The root gets
@@ -149,7 +158,11 @@ Public Class bak_upper_return
         ' Button2_Click.
         newname = System.IO.Path.ChangeExtension(System.IO.Path.GetFileName(TextBox2.Text), major.backup_extention_read())
         My.Computer.FileSystem.RenameFile(ss, newname)
-        MsgBox("دریافت اطلاعات با موفقیت به پایان رسید", MsgBoxStyle.Information, "پایان کار")
+        If e.Error IsNot Nothing Then
+            major.msg(e.Error.ToString)
+        Else
+            MsgBox("دریافت اطلاعات با موفقیت به پایان رسید", MsgBoxStyle.Information, "پایان کار")
+        End If
 
         Me.start_butt.Enabled = True
     End Sub
