@@ -162,10 +162,12 @@ Partial Public Class master
     ''' <returns>وضعیت بولین</returns>
     ''' <remarks>در دست اصلاح و تصویب</remarks>
     Function date_tester(ByVal a As String, ByVal msg As String) As Boolean
-        ' Each range is checked on its own: first the day (last two characters) for 1 to 31, then
-        ' the month (characters 6-7) for 1 to 12. Neither the year nor the length of the given
-        ' month is checked, so 1391-12-31 passes.
+        ' First the day (last two characters) is checked for 1 to 31, then the month (characters
+        ' 6-7) for 1 to 12, then the day against the length of that month. The year (characters
+        ' 1-4) is used only to tell whether month 12 has 30 days.
         Dim d As Integer = 0
+        Dim dd As Integer = 0
+        Dim pc As New PersianCalendar
         Try
             ' True is set first, so an exception caught below also returns True.
             date_tester = True
@@ -181,6 +183,12 @@ Partial Public Class master
             End If
             d = Val(Mid(a, 6, 2))
             If d > 12 Or d = 0 Then
+                MsgBox("تاریخ " & msg & " اشتباه وارد شده است", MsgBoxStyle.Information, "هشدار")
+                date_tester = False
+                Exit Function
+            End If
+            dd = Val(Microsoft.VisualBasic.Right(a, 2))
+            If (d >= 7 AndAlso dd = 31) OrElse (d = 12 AndAlso dd = 30 AndAlso Not pc.IsLeapYear(CInt(Val(Microsoft.VisualBasic.Left(a, 4))))) Then
                 MsgBox("تاریخ " & msg & " اشتباه وارد شده است", MsgBoxStyle.Information, "هشدار")
                 date_tester = False
                 Exit Function
@@ -253,9 +261,8 @@ Partial Public Class master
         Dim out As Byte()
         Dim ms As New System.IO.MemoryStream()
         bmp.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
-        ' GetBuffer returns the stream's whole internal array, which can be longer than the saved
-        ' image. Bytes past ms.Length are spare capacity.
-        out = ms.GetBuffer()
+        ' ToArray returns only the ms.Length bytes of the saved image.
+        out = ms.ToArray()
         bmp.Dispose()
         ms.Close()
         BmpToBytes_MemStream = out
