@@ -291,9 +291,9 @@ ByVal mobile1 As Control, ByVal p_code As Control, ByVal email As Control, ByVal
                 Else
                     Dim truee1 As New galretia.security_centerTableAdapters.userTableAdapter
                     Dim truee As New security_center.userDataTable
-                    truee1.FillBy_num(truee, Val(ddd.SelectedIndex) + 1)
+                    truee1.FillBy_num(truee, Val(ddd.SelectedValue))
 
-                    If Val(pass_tb.Text) = truee.Rows(0)(2) Then
+                    If truee.Rows.Count > 0 AndAlso pass_tb.Text = truee.Rows(0)(2).ToString Then
                         Exit Do
                     Else
                         Dim r As MsgBoxResult = MsgBox("رمز وارد شده صحیح نیست !آیا میخواهید مجدادا تلاش نمایید", MsgBoxStyle.YesNo, "ورود به برنامه")
@@ -376,9 +376,9 @@ ByVal mobile1 As Control, ByVal p_code As Control, ByVal email As Control, ByVal
                 Else
                     Dim truee1 As New galretia.security_centerTableAdapters.userTableAdapter
                     Dim truee As New security_center.userDataTable
-                    truee1.FillBy_num(truee, Val(ddd.SelectedIndex) + 1)
+                    truee1.FillBy_num(truee, Val(ddd.SelectedValue))
 
-                    If Val(pass_tb.Text) = truee.Rows(0)(2) Then
+                    If truee.Rows.Count > 0 AndAlso pass_tb.Text = truee.Rows(0)(2).ToString Then
                         Exit Do
                     Else
                         Dim r As MsgBoxResult = MsgBox("رمز وارد شده صحیح نیست !آیا میخواهید مجدادا تلاش نمایید", MsgBoxStyle.YesNo, "ورود به برنامه")
@@ -466,7 +466,7 @@ ByVal mobile1 As Control, ByVal p_code As Control, ByVal email As Control, ByVal
                     Dim truee As New security_center.userDataTable
                     truee1.FillBy_num(truee, Val(ddd.SelectedValue))
 
-                    If Val(pass_tb.Text) = truee.Rows(0)(2) Then
+                    If truee.Rows.Count > 0 AndAlso pass_tb.Text = truee.Rows(0)(2).ToString Then
                         Exit Do
                     Else
                         Dim r As MsgBoxResult = MsgBox("رمز وارد شده صحیح نیست !آیا میخواهید مجدادا تلاش نمایید", MsgBoxStyle.YesNo, "ورود به برنامه")
