@@ -600,7 +600,7 @@ Partial Public Class master
         System.Diagnostics.Process.Start("shutdown", "-r -t 00")
     End Sub
     Public Sub logOff_os()
-        System.Diagnostics.Process.Start("shutdown", "-l -t 00")
+        System.Diagnostics.Process.Start("shutdown", "-l")
     End Sub
 #End Region
 
@@ -654,6 +654,7 @@ Partial Public Class master
         Dim g As Graphics = Graphics.FromImage(RetBmp)
 
         g.DrawImage(SrcBmp, srcRect, dstRect, GraphicsUnit.Pixel)
+        g.Dispose()
         Return RetBmp
     End Function
 
@@ -673,6 +674,7 @@ Partial Public Class master
         Dim g As Graphics = Graphics.FromImage(RetBmp)
 
         g.DrawImage(SrcBmp, srcRect, dstRect, GraphicsUnit.Pixel)
+        g.Dispose()
         ' Return the resized bitmap
         Return RetBmp
     End Function
@@ -683,10 +685,11 @@ Partial Public Class master
         Dim mypic As Bitmap = My.Resources.no
         Try
             If File.Exists(fn) Then
-                Dim lfs As New FileStream(fn, FileMode.Open, FileAccess.Read)
-                mypic = System.Drawing.Bitmap.FromStream(lfs)
-                lfs.Close()
-                lfs.Dispose()
+                Using lfs As New FileStream(fn, FileMode.Open, FileAccess.Read)
+                    Using img As Image = System.Drawing.Bitmap.FromStream(lfs)
+                        mypic = New Bitmap(img)
+                    End Using
+                End Using
             Else
                 If msg_show Then MsgBox("کاربر گرامی: فایل تصویر انتخاب شده موجود نیست", 64, "")
                 Return My.Resources.no
@@ -831,6 +834,8 @@ Partial Public Class master
             m.ShowDialog()
         Catch ex As Exception
             msg(ex.ToString)
+        Finally
+            m.Dispose()
         End Try
     End Sub
 #End Region
