@@ -56,10 +56,10 @@ Partial Public Class master
                 End If
                 ' Width and visibility are keyed by column name, so they follow the column if its
                 ' position changes.
-                ini_reader.Write(grid_num, "col_" & col_name & "_width", dg.Columns(col_name).Width)
+                ini_reader.Write(grid_num, "col_" & col_name & "_width", dg.Columns(i).Width)
                 ' grid_stt_loader reads the same "_visibe" key. Both spellings must stay
                 ' identical, or every column loads as visible.
-                ini_reader.Write(grid_num, "col_" & col_name & "_visibe", dg.Columns(col_name).Visible)
+                ini_reader.Write(grid_num, "col_" & col_name & "_visibe", dg.Columns(i).Visible)
                 ' Maps position i to its key name so grid_stt_loader can find the width and
                 ' visibility keys by position.
                 ini_reader.Write(grid_num, "col_" & i.ToString & "_column_name", col_name)
@@ -68,10 +68,10 @@ Partial Public Class master
             cf = dg.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(c) c.DisplayIndex = 0)
             ' Each column is taken by its DisplayIndex, so col_index_N holds the name shown at
             ' position N. With no columns, cf is Nothing here and the write throws into the Catch.
-            ini_reader.Write(grid_num, "col_index_0", cf.DataPropertyName)
+            ini_reader.Write(grid_num, "col_index_0", cf.Name)
             For i As Integer = 1 To dg.Columns.Count - 1
                 cf = dg.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DisplayIndex = i)
-                ini_reader.Write(grid_num, "col_index_" & i.ToString, cf.DataPropertyName)
+                ini_reader.Write(grid_num, "col_index_" & i.ToString, cf.Name)
             Next
             If save_all_setting = True Then
                 ini_reader.Write(grid_num, "rows_autosize_mode", dg.AutoSizeRowsMode)
@@ -130,10 +130,10 @@ Partial Public Class master
                 If col_name = "" Then
                     col_name = dg.Columns(i).Name
                 End If
-                ' If a stored name matches no grid column, dg.Columns(col_name) returns Nothing.
-                ' The exception goes to the Catch and the remaining settings are not applied.
-                dg.Columns(col_name).Width = ini_reader.ReadInteger(grid_num, "col_" & col_name & "_width", 100)
-                dg.Columns(col_name).Visible = ini_reader.ReadBoolean(grid_num, "col_" & col_name & "_visibe", True)
+                ' The stored name is only the key; the column is the one at position i, as in the
+                ' saver, since a bound column's name can differ from its data property name.
+                dg.Columns(i).Width = ini_reader.ReadInteger(grid_num, "col_" & col_name & "_width", 100)
+                dg.Columns(i).Visible = ini_reader.ReadBoolean(grid_num, "col_" & col_name & "_visibe", True)
             Next
             For i As Integer = 0 To dg.Columns.Count - 1
                 col_name = ini_reader.ReadString(grid_num, "col_index_" & i.ToString)
@@ -311,8 +311,8 @@ Partial Public Class master
             ' The "info" source is renamed to "infoo" with alias "info", and tname follows, so
             ' cell expressions and the agre_reader section below use "infoo".
             If tname = "info" Then
-                st.DataSources.Item("info").Name = "infoo"
                 st.DataSources.Item("info").Alias = "info"
+                st.DataSources.Item("info").Name = "infoo"
                 tname = "infoo"
             End If
             dbb.DataSourceName = tname
