@@ -40,7 +40,7 @@ Partial Public Class master
             For i As Integer = 0 To Data_GridView.Columns.Count - 1
                 builder.Append(Data_GridView.Columns.Item(i).HeaderText)
 
-                If Not [cell] = Data_GridView.Columns.Count - 1 Then
+                If Not i = Data_GridView.Columns.Count - 1 Then
                     builder.Append(vbTab)
                 End If
             Next
@@ -71,7 +71,7 @@ Partial Public Class master
                 If Not Dt.Columns.Item(i).Caption = "dell" Then
                     builder.Append(Dt.Columns.Item(i).Caption)
 
-                    If Not [cell] = Dt.Columns.Count - 1 Then
+                    If Not i = Dt.Columns.Count - 1 Then
                         builder.Append(vbTab)
                     End If
                 End If
@@ -107,9 +107,10 @@ Partial Public Class master
                 .Close()
             End With
         Catch ex As Exception
-            msg(ex.ToString)
+            Throw
         Finally
             sb = Nothing
+            If sw IsNot Nothing Then sw.Close()
             sw = Nothing
             fs = Nothing
         End Try
@@ -357,7 +358,7 @@ Partial Public Class master
             SQLCOMMAND.Connection = TableAdapterBase.OpenConnection(conn)
             Dim adp As Object = SQLCOMMAND.ExecuteScalar
             If IsDBNull(adp) Or adp Is Nothing Then
-                sql_agre_query = 0
+                sql_agre_query = default_value
             Else
                 sql_agre_query = adp
             End If
