@@ -479,7 +479,7 @@ Partial Public Class master
         If ex.GetType Is GetType(System.IndexOutOfRangeException) Then
             MsgBox("کاربر گرامی : در محدوده مورد نظر اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Critical, "اخطار")
             Return Nothing
-        ElseIf ex.GetType Is GetType(System.StackOverflowException) Then
+        ElseIf ex.GetType Is GetType(System.ArgumentException) Then
             MsgBox("کاربر گرامی :تعداد حرف ها و یا اعداد وارد شده در یکی از خانه ها بیشتر از محدوده مجاز میباشد", MsgBoxStyle.Critical, "اخطار")
             Return Nothing
         End If
