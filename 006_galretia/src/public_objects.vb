@@ -249,6 +249,8 @@ Module public_objects
             len1 = 4
         ElseIf len_m >= ((length * 4) - (diff * 3)) + 1 AndAlso len_m <= (length * 5) - (diff * 4) - 1 Then
             len1 = 5
+        ElseIf len_m = 0 Then
+            len1 = 0
         Else
             len1 = -1
         End If
