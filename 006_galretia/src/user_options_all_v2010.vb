@@ -37,9 +37,13 @@ Public Class user_options_all_v2010
             user_option_perm.Filename = major.pathh("\data\base\fontlist_" & major.sett_reader2_all(17, "caltevex") & ".dll")
 
 
-            ' Both fillers share one Try. If building the names fails, permissions are not loaded
-            ' either.
-            Call tre_name_filler()
+            ' If building the names fails, the error is shown and permissions are still loaded
+            ' for the nodes that were built.
+            Try
+                Call tre_name_filler()
+            Catch ex As Exception
+                major.msg(ex.ToString)
+            End Try
             Call tre_permission_filler()
 
         Catch ex As Exception
@@ -62,6 +66,7 @@ Public Class user_options_all_v2010
 
         If post_count > 0 Then
             Me.TreeView1.BeginUpdate()
+            Try
             ' Nodes(g - 1) below relies on the keys m_I_1, m_I_2, … being numbered with no gaps,
             ' so that key g lands at index g - 1. Each level reads at most 20 children, and an
             ' empty value stops a child from being added. Top-level entries are added even when
@@ -101,7 +106,9 @@ Public Class user_options_all_v2010
                 Next
 
             Next
-            Me.TreeView1.EndUpdate()
+            Finally
+                Me.TreeView1.EndUpdate()
+            End Try
         End If
     End Sub
 
