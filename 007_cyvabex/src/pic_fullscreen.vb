@@ -298,6 +298,7 @@ Public Class pic_fullscreen
             WorkspaceViewer1.Image.Save(save_path, _ImageEncoder, Nothing)
         Catch ex As Exception
             MsgBox("به دلیل ناسازگاری فایل شما قادر به چاپ نیستم.برای چاپ می توانید از صفحه قبلی اینکار را بکنید. یا در صفحه قبل و اجرا در ویندوز آنرا با برنامه دلخواه خودتان اجرا کنید" + ex.ToString)
+            Return
 
         End Try
         image_print(Image.FromFile(save_path), "p")
