@@ -227,12 +227,15 @@ Public Module public_objects
         Dim PathImage As String = IO.Path.GetFullPath(pathh)
         Dim MyPic As New Bitmap(PathImage)
         Dim g As Graphics = Graphics.FromImage(MyPic)
+        Dim ff As New Font("tahoma", 11, FontStyle.Bold)
         Try
-            g.DrawString(textt, New Font("tahoma", 11, FontStyle.Bold) _
+            g.DrawString(textt, ff _
                          , Brushes.Maroon, New Point(xloc, yloc))
         Catch ex As Exception
 
         End Try
+        ff.Dispose()
+        g.Dispose()
 
         Dim vvv As Integer = 100
         Return MyPic
@@ -364,6 +367,7 @@ Public Module public_objects
                                 zz.Entries.Extract(i, out_put_path)
                             End If
                             att_pic = major.pic_loader(out_put_path, False)
+                            zz.Close()
                             major.show_hide_progress(2, "در حال آماده سازی تصاویر ")
                             Return att_pic
                         End If
@@ -431,6 +435,7 @@ Public Module public_objects
                             If (entry_extention = ".jpg") Or (entry_extention = ".jpeg") Or (entry_extention = ".png") Or (entry_extention = ".bmp") Or (entry_extention = ".gif") Or (entry_extention = ".tiff") Or (entry_extention = ".tif") Then
                                 zz.Entries.Extract(i, out_put_path)
                             End If
+                            zz.Close()
                             major.show_hide_progress(2, "در حال آماده سازی تصاویر ")
                             Return out_put_path
                         End If
