@@ -70,7 +70,8 @@ Public Class master
             End If
             If stage = 2 Then
 
-                For Each form__ As Form In Application.OpenForms
+                For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+                    Dim form__ As Form = Application.OpenForms(i)
                     If form__.Name = "progress" Then form__.Close()
 
                 Next
