@@ -19,17 +19,17 @@ Public Class qoran_setting
             ' number font, each as name, size and style text.
             If Label1.Font.Name <> "" Then
                 major.sett_writer2(11, Label1.Font.Name)
-                major.sett_writer2(12, Label1.Font.Size.ToString)
+                major.sett_writer2(12, Label1.Font.Size.ToString(System.Globalization.CultureInfo.InvariantCulture))
                 major.sett_writer2(13, Label1.Font.Style.ToString)
             End If
             If Label2.Font.Name <> "" Then
                 major.sett_writer2(14, Label2.Font.Name)
-                major.sett_writer2(15, Label2.Font.Size.ToString)
+                major.sett_writer2(15, Label2.Font.Size.ToString(System.Globalization.CultureInfo.InvariantCulture))
                 major.sett_writer2(16, Label2.Font.Style.ToString)
             End If
             If Label5.Font.Name <> "" Then
                 major.sett_writer2(17, Label5.Font.Name)
-                major.sett_writer2(18, Label5.Font.Size.ToString)
+                major.sett_writer2(18, Label5.Font.Size.ToString(System.Globalization.CultureInfo.InvariantCulture))
                 major.sett_writer2(19, Label5.Font.Style.ToString)
             End If
         Catch ex As Exception
