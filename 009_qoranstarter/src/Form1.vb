@@ -15,7 +15,8 @@ Public Class Form1
     Dim iii As Integer
     Dim az1, az2, az3 As Integer
     Private Sub f11NetButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetButton3.Click
-        Dim fq As New belvivel.qoran_form
+        Static fq As belvivel.qoran_form
+        If fq Is Nothing OrElse fq.IsDisposed Then fq = New belvivel.qoran_form
         If fq.Visible Then
             fq.BringToFront()
         Else
@@ -24,7 +25,8 @@ Public Class Form1
     End Sub
 
     Private Sub f12NetButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetButton4.Click
-        Dim dd As New belvivel.doas
+        Static dd As belvivel.doas
+        If dd Is Nothing OrElse dd.IsDisposed Then dd = New belvivel.doas
         If dd.Visible Then
             dd.BringToFront()
         Else
@@ -137,6 +139,9 @@ Public Class Form1
         Dim cs As New belvivel.cal_setting
         cs.ShowDialog()
         monasebatt()
+        az1 = azan(azan_sobh_Label3.Text)
+        az2 = azan(zohr_azan_Label8.Text)
+        az3 = azan(maqreb_azanLabel24.Text)
 
     End Sub
     Function datee(ByVal day_name As Control, ByVal today_date As Control) As String
@@ -484,11 +489,11 @@ skip:
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            ' Compared as minutes of the day with az1-az3, e.g. 19:05 is 1145.
-            aaa = Format(Now(), "HH:mm")
-            iii = azan(aaa)
+            ' Compared as minutes of the day with az1-az3, e.g. 19:05 is 1145. The tick passes
+            ' the same minute it checks, so both see one value.
+            Dim cur As Integer = CInt(e.Argument)
 
-            If az1 = iii Or az2 = iii Or az3 = iii Then
+            If az1 = cur Or az2 = cur Or az3 = cur Then
 
             Else
                 ' Reached in every minute that matches none of az1-az3, which re-arms flags 5-7
@@ -519,12 +524,14 @@ skip:
         End Try
 
         If BackgroundWorker1.IsBusy <> True Then
-            BackgroundWorker1.RunWorkerAsync()
+            aaa = Format(Now(), "HH:mm")
+            iii = azan(aaa)
+            BackgroundWorker1.RunWorkerAsync(iii)
             Try
 
 
-                ' iii is written by the worker started just above, so this Select may see that
-                ' run's value or the one left by the previous tick. With a 45 s interval at least
+                ' iii is set just above and passed to the worker, so this Select and the worker
+                ' check the same minute. With a 45 s interval at least
                 ' one tick falls in each minute.
                 Select Case iii
                     Case az1
