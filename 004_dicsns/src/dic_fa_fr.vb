@@ -125,6 +125,7 @@ Public Class dic_fa_fr
         Dim word_A As String = ""
         Dim word_P As String = ""
         master.show_hide_progress(1)
+        Try
         If x = 2 Then
             Dim num As Integer = S0TableAdapter.max_num().GetValueOrDefault() + 1
             If (x > -1) And (y > -1) Then
@@ -146,6 +147,8 @@ Public Class dic_fa_fr
                                                  "", "", "", "", _
                                                  master.current_user_read, CInt(master.current_user_code_read), master.current_date_read, Format(Now, "HH:mm:ss"), _
                                                  master.sett_reader2(8), Val(master.sett_reader2(7)), "آماده حفظ", 0, textbox9.Rtf, textbox10.Rtf, "")
+                textbox9.Dispose()
+                textbox10.Dispose()
                 If num_out > 0 Then
                     Me.DataGridViewX3.Rows.Add()
 
@@ -157,6 +160,9 @@ Public Class dic_fa_fr
                 End If
             End If
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         master.show_hide_progress(2)
     End Sub
 
@@ -184,7 +190,7 @@ Public Class dic_fa_fr
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -232,6 +238,8 @@ Public Class dic_fa_fr
                                                  "", "", "", "", _
                                                  master.current_user_read, CInt(master.current_user_code_read), master.current_date_read, Format(Now, "HH:mm:ss"), _
                                                  master.sett_reader2(8), Val(master.sett_reader2(7)), "آماده حفظ", 0, textbox9.Rtf, textbox10.Rtf, "")
+                textbox9.Dispose()
+                textbox10.Dispose()
                 ' num_out is the number of rows inserted. The card is listed in DataGridViewX3
                 ' only when the database accepted it.
                 If num_out > 0 Then
@@ -247,7 +255,7 @@ Public Class dic_fa_fr
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 ' The progress indicator shown above is hidden here even when the insert throws.
 out1:
@@ -315,6 +323,8 @@ out1:
                                                  "", "", "", "", _
                                                  master.current_user_read, CInt(master.current_user_code_read), master.current_date_read, Format(Now, "HH:mm:ss"), _
                                                  master.sett_reader2(8), Val(master.sett_reader2(7)), "آماده حفظ", 0, textbox9.Rtf, textbox10.Rtf, "")
+                textbox9.Dispose()
+                textbox10.Dispose()
                 If num_out > 0 Then
                     Me.DataGridViewX3.Rows.Add()
 
@@ -328,7 +338,7 @@ out1:
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 out2:
         master.show_hide_progress(2)
@@ -377,7 +387,7 @@ out2:
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
 
