@@ -135,6 +135,7 @@ Public Class dic_fa_ita
         Dim tmp2 As String = ""
         Dim tmp_txt As Integer
         master.show_hide_progress(1)
+        Try
         If Colindex = 2 Then
             Dim i As Integer = Me.S0TableAdapter.max_num().GetValueOrDefault() + 1
             If Colindex > -1 And Rowindex > -1 Then
@@ -163,6 +164,8 @@ Public Class dic_fa_ita
                                                           , word_rich.Rtf _
                                                           , mean_rich.Rtf _
                                                           , "")
+                word_rich.Dispose()
+                mean_rich.Dispose()
 
                 If counter_num_add > 0 Then
                     Me.DataGridViewX3.Rows.Add()
@@ -174,6 +177,9 @@ Public Class dic_fa_ita
                 End If
             End If
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         master.show_hide_progress(2)
     End Sub
 
@@ -205,7 +211,7 @@ Public Class dic_fa_ita
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -266,6 +272,8 @@ Public Class dic_fa_ita
                                                           , word_rich.Rtf _
                                                           , mean_rich.Rtf _
                                                           , "")
+                    word_rich.Dispose()
+                    mean_rich.Dispose()
 
                     If counter_num_add > 0 Then
                         Me.DataGridViewX3.Rows.Add()
@@ -280,7 +288,7 @@ Public Class dic_fa_ita
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -359,6 +367,8 @@ Public Class dic_fa_ita
                                                                , word_rich.Rtf _
                                                                , mean_rich.Rtf _
                                                                , "")
+                    word_rich.Dispose()
+                    mean_rich.Dispose()
                     If counter_num_add > 0 Then
                         Me.DataGridViewX3.Rows.Add()
                         tmp_txt = i
@@ -370,7 +380,7 @@ Public Class dic_fa_ita
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
@@ -420,7 +430,7 @@ Public Class dic_fa_ita
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         master.show_hide_progress(2)
     End Sub
