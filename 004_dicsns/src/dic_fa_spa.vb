@@ -131,6 +131,7 @@ Public Class dic_fa_spa
         Dim spa As String = ""
         Dim far As String = ""
         show_hide_progress(1)
+        Try
 
         If column = 2 Then
             Dim num_max As Nullable(Of Integer) = S0TableAdapter.max_num()
@@ -152,6 +153,8 @@ Public Class dic_fa_spa
                     current_date_read, Format(Now, "HH:mm:ss"), _
                     sett_reader2(8), Val(sett_reader2(7)), "آماده حفظ", 0, _
                     word_richtextbox.Rtf, mean_richtextbox.Rtf, "")
+                word_richtextbox.Dispose()
+                mean_richtextbox.Dispose()
 
                 If exist > 0 Then
                     DataGridViewX3.Rows.Add()
@@ -169,6 +172,9 @@ Public Class dic_fa_spa
 
         End If
 
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         show_hide_progress(2)
 
     End Sub
@@ -198,7 +204,7 @@ Public Class dic_fa_spa
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -258,6 +264,8 @@ Public Class dic_fa_spa
                         current_date_read, Format(Now, "HH:mm:ss"), _
                         sett_reader2(8), Val(sett_reader2(7)), "آماده حفظ", 0, _
                         word_richtextbox.Rtf, mean_richtextbox.Rtf, "")
+                    word_richtextbox.Dispose()
+                    mean_richtextbox.Dispose()
 
 
 
@@ -279,7 +287,7 @@ Public Class dic_fa_spa
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
 
@@ -349,6 +357,8 @@ Public Class dic_fa_spa
                         current_date_read, Format(Now, "HH:mm:ss"), _
                         sett_reader2(8), Val(sett_reader2(7)), "آماده حفظ", 0, _
                         word_richtextbox.Rtf, mean_richtextbox.Rtf, "")
+                    word_richtextbox.Dispose()
+                    mean_richtextbox.Dispose()
 
                     If exist > 0 Then
                         DataGridViewX3.Rows.Add()
@@ -365,7 +375,7 @@ Public Class dic_fa_spa
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
@@ -414,7 +424,7 @@ Public Class dic_fa_spa
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         show_hide_progress(2)
     End Sub
