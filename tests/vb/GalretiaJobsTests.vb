@@ -53,6 +53,10 @@ Public Class GalretiaJobsTests
         Assert.False(ok)
         Assert.Contains(said, Function(s) s.Contains("رمز وارد شده صحیح نیست"))
         Assert.True(main.IsDisposed)
+
+        ' The password is compared as text: a right password with more typed after it is wrong.
+        said = Answering(Sub() ok = major.main_load_lite(New Form, user, day, today), Login(0, "1234x"))
+        Assert.False(ok)
     End Sub
 
     <Fact>
@@ -319,6 +323,7 @@ Public Class GalretiaJobsTests
         Find(Of TextBox)(f, "TextBox2").Text = bad
         Dim said = Answering(Sub() Click(f, "start_butt"))
         Assert.Contains(said, Function(s) s.Contains("outside the program folder"))
+        Assert.True(File.Exists(bad), "the refused backup keeps its name")
         Assert.False(File.Exists(Path.Combine(Path.GetDirectoryName(Application.StartupPath), "t_escaped.txt")))
         f.Close()
     End Sub
@@ -353,7 +358,7 @@ Public Class GalretiaJobsTests
         f.Show()
         Assert.Equal("دفتر کار", Find(Of Label)(f, "poduct_name").Text)
         Assert.Equal("نسخه طلا", Find(Of Label)(f, "edit_Label7").Text)
-        Assert.StartsWith("1.0.0.", Find(Of Label)(f, "product_version").Text)
+        Assert.Matches("^1\.0\.0\.\d+$", Find(Of Label)(f, "product_version").Text)
         f.Close()
     End Sub
 

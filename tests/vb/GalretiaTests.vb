@@ -84,6 +84,7 @@ Public Class GalretiaTests
         Dim xls As String = Path.Combine(Path.GetTempPath, "t_grid.xls")
         major.grid_ToExcel_Export(xls, dg)
         Assert.Contains("کتاب", File.ReadAllText(xls))
+        Assert.StartsWith(dg.Columns(0).HeaderText & vbTab & "قیمت" & vbCrLf, File.ReadAllText(xls))
     End Sub
 
     <Fact>

@@ -82,6 +82,11 @@ Public Class QoranStarterTests
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is belvivel.qoran_form)
         Run(f, "Form1_KeyDown", f, New KeyEventArgs(Keys.F12))
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is belvivel.doas)
+        ' A second press brings the open reader and prayers to the front.
+        Run(f, "Form1_KeyDown", f, New KeyEventArgs(Keys.F11))
+        Run(f, "Form1_KeyDown", f, New KeyEventArgs(Keys.F12))
+        Assert.Single(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is belvivel.qoran_form)
+        Assert.Single(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is belvivel.doas)
         Quit(f)
     End Sub
 
