@@ -46,7 +46,6 @@ Public Class salamat
     ''' It always returns an empty string.
     ''' </summary>
     Function data_loader()
-        Dim txtf As String
         Dim col As Integer = -14726787
         Dim f_name As String = "tahoma", f_size As String = "2"
 
@@ -58,7 +57,6 @@ Public Class salamat
         gvz = "<body  bgcolor=" + Chr(34) + "rgb(" & Color.FromArgb(Color.WhiteSmoke.ToArgb).R.ToString + "," + Color.FromArgb(Color.WhiteSmoke.ToArgb).G.ToString + "," + Color.FromArgb(Color.WhiteSmoke.ToArgb).B.ToString + ")" + Chr(34) + " > "
 
         Dim body2 As String = gvz
-        Dim b_t As String = "Bold", rg_t As String = "Regular"
         ' The desc text is inserted as-is, so markup stored in it is rendered.
         body2 = body2 + "<div dir=""rtl""  align=""right"" >" + font5 + TextBox1.Text + "</font></div>"
         Dim t_text As String = body2 + "</body>"

@@ -184,7 +184,7 @@ Public Class dic_fa_en_complete
 
                 ' The card is stored with status code 0. The list of all cards is filled with
                 ' status code 0, so a new card shows up there after a refill.
-                Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, CType(rt1.Rtf, String), CType(rt2.Rtf, String), "")
+                Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, rt1.Rtf, rt2.Rtf, "")
                 rt1.Dispose()
                 rt2.Dispose()
 
@@ -278,7 +278,7 @@ Public Class dic_fa_en_complete
                     rt1.Text = tmp_str1
                     rt2.Text = tmp_str2
 
-                    Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, CType(rt1.Rtf, String), CType(rt2.Rtf, String), "")
+                    Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, rt1.Rtf, rt2.Rtf, "")
                     rt1.Dispose()
                     rt2.Dispose()
 
@@ -367,7 +367,7 @@ Public Class dic_fa_en_complete
                     rt1.Text = tmp_str1
                     rt2.Text = tmp_str2
 
-                    Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, CType(rt1.Rtf, String), CType(rt2.Rtf, String), "")
+                    Dim q As Integer = Me.S0TableAdapter.Insert(num, tmp_str1, "", tmp_str2, master.current_date_read, Format(Now, "HH:mm"), "", "", "", "", "", "", "", master.current_user_read, CType(master.current_user_code_read(), Integer), master.current_date_read, Format(Now, "HH:mm:ss"), master.sett_reader2(8), CType(Val(master.sett_reader2(7)), Integer), "آماده حفظ", 0, rt1.Rtf, rt2.Rtf, "")
                     rt1.Dispose()
                     rt2.Dispose()
 

@@ -260,13 +260,11 @@ Partial Public Class master
         ' throws and stops the layout.
         Dim comp(150) As Stimulsoft.Report.Components.StiText
         Dim h As Integer = 0
-        Dim q As Integer = 0
         Dim t As Stimulsoft.Report.Components.StiText
         Dim data_tb_sort_order() As String
         Dim pb_left As Double
         Dim total_col_width As Double
         Dim col_width_offset(150) As Integer
-        Dim total_grid_col_width As Integer = 0
         Dim comp_name(150) As String
         Dim header_name(150) As String
         i = 0

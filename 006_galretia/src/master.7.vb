@@ -24,8 +24,6 @@ Partial Public Class master
         conn_str = conn_string
         cmd_text = sql_cmd
         Dim sys_cmd2 = New SqliteDataAdapter(cmd_text, TableAdapterBase.OpenConnection(conn_str))
-        Dim intcounter As Integer
-        intcounter = 0
         sys_cmd2.Fill(CType(xyz, DataTable))
         Return xyz
     End Function
@@ -287,8 +285,6 @@ Partial Public Class master
         conn_str = conn_string
         cmd_text = sql_cmd
         Dim sys_cmd2 = New SqliteDataAdapter(cmd_text, TableAdapterBase.OpenConnection(conn_str))
-        Dim intcounter As Integer
-        intcounter = 0
         sys_cmd2.Fill(CType(xyz, DataTable))
         Return xyz
 
@@ -337,8 +333,6 @@ Partial Public Class master
 
         cmd_text = sql_cmd
         Dim sys_cmd2 = New System.Data.SqlClient.SqlDataAdapter(cmd_text, conn_str)
-        Dim intcounter As Integer
-        intcounter = 0
         sys_cmd2.Fill(CType(xyz, DataTable))
         Return xyz
 
@@ -373,8 +367,6 @@ Partial Public Class master
     Function sql_dic_return_query(ByVal table_name As String, ByVal sql_cmd As String, ByVal where_clause As String, ByVal conn_string As String, ByVal return_row_num As Integer) As Dictionary(Of String, String)
         Dim dic = New Dictionary(Of String, String)
         Dim sql_tbl_1r As DataTable
-        Dim intcounter As Integer
-        intcounter = 0
         sql_tbl_1r = New DataTable
         If where_clause = "" Then
             sql_cmd = "SELECT " & sql_cmd & " FROM " & table_name
@@ -407,8 +399,6 @@ Partial Public Class master
     Function sql_table_return_query(ByVal table_name As String, ByVal sql_cmd As String, Optional ByVal where_clause As String = "", Optional ByVal conn_string As String = ("Data Source=|DataDirectory|\data\base\main.db")) As DataTable
 
         Dim sql_tbl As DataTable
-        Dim intcounter As Integer
-        intcounter = 0
 
         sql_tbl = New DataTable
 
@@ -431,8 +421,6 @@ Partial Public Class master
     Function sql_table_return_date_base(ByVal table_name As String, ByVal date_field As String, ByVal date_value1 As String, ByVal date_value2 As String, ByVal ending_sql As String, Optional ByVal conn_string As String = ("Data Source=|DataDirectory|\data\base\main.db")) As DataTable
 
         Dim sql_tbl As DataTable
-        Dim intcounter As Integer
-        intcounter = 0
 
         sql_tbl = New DataTable
 

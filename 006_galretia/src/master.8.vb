@@ -9,7 +9,6 @@ Partial Public Class master
     Public Sub numeric_text_box(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Try
             Dim temp_txt As TextBox = DirectCast(sender, TextBox)
-            Dim keyb As Char = e.KeyChar
             ' Digits pass only if the text with the key appended still parses as a number.
             If IsNumeric(e.KeyChar) And e.KeyChar <> "-" Then
                 e.Handled() = Not IsNumeric(temp_txt.Text & e.KeyChar)
@@ -400,7 +399,6 @@ Partial Public Class master
             return_txt = "err_" & ex.Message
             GoTo last
         End Try
-        Dim str_date As String = Now().ToString
         date_from_string = dahaddaa.ToString()
         Return date_from_string
 last:

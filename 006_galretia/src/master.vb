@@ -484,7 +484,6 @@ Partial Public Class master
             Return Nothing
         End If
         ' Exceptions of any other type get no message. They only close the progress windows.
-        Dim f As New Form
         major.show_hide_progress(2)
 
         Return Nothing

@@ -237,7 +237,6 @@ Public Module public_objects
         ff.Dispose()
         g.Dispose()
 
-        Dim vvv As Integer = 100
         Return MyPic
     End Function
 
@@ -335,7 +334,6 @@ Public Module public_objects
         Dim entry_extention As String
         Dim out_put_path As String
         Dim zip_index As String
-        Dim r_ini As New galretia.ini_reader.IniReader("")
         major.show_hide_progress(1, "در حال آماده سازی تصاویر ")
         Try
 
@@ -407,7 +405,6 @@ Public Module public_objects
         Dim entry_extention As String
         Dim out_put_path As String
         Dim zip_index As String
-        Dim r_ini As New galretia.ini_reader.IniReader("")
         major.show_hide_progress(1, "در حال آماده سازی تصاویر ")
         Try
 
@@ -482,7 +479,6 @@ Public Module public_objects
 
     Public Sub image_print_sub(ByVal im As Image, ByVal po As String)
         Dim im_page As Stimulsoft.Report.Components.StiPage = New Stimulsoft.Report.Components.StiPage
-        Dim d_comment As String = ""
         im_page = pic_print_preview.StiReport1.GetComponentByName("Page1")
         Dim max_page As Integer
         Dim image_width As Integer

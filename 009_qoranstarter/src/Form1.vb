@@ -41,7 +41,6 @@ Public Class Form1
     Sub monasebatt()
         Dim om As New belvivel.master
         Dim dd As New System.Globalization.PersianCalendar
-        Dim m As New belvivel.master
 
         ofoq_Label26.Text = "اوقات شرعی به افق " & oq.city_name_local()
         om.monasebat(dd.GetDayOfMonth(Now.Date), dd.GetMonth(Now.Date), monasebat, azan_sobh_Label3, toloo_Label4, zohr_azan_Label8, maqreb_azanLabel24)
