@@ -1,6 +1,6 @@
 Public Class salamat
     Dim can_save As Boolean = True
-    Private Sub ebooks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub salamat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 ' KeyPreview lets the form see Enter and Escape before the focused control.
@@ -10,7 +10,7 @@ Public Class salamat
         End Select
     End Sub
 
-    Private Sub ebooks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub salamat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' While false, the search boxes' TextChanged handlers skip their refill until loading
         ' ends.
         can_save = False

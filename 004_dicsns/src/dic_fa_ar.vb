@@ -62,7 +62,7 @@ Public Class dic_fa_ar
 
     End Sub
 
-    Private Sub dic_fa_en_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub dic_fa_ar_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is True on the form, so these keys reach here even while a text box has
         ' focus.
         Select Case e.KeyCode

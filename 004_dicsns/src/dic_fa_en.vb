@@ -94,7 +94,7 @@ Public Class dic_fa_en
         End Select
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_en_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             Softgroup.NetButton.License.LicenseKey = "YOUR_LICENSE_KEY"

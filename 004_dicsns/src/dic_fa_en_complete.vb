@@ -87,7 +87,7 @@ Public Class dic_fa_en_complete
     End Sub
 
 
-    Private Sub dic_fa_en_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub dic_fa_en_complete_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         ' KeyPreview is set on the form, so these keys are handled whatever control has focus.
         Select Case e.KeyCode
@@ -125,7 +125,7 @@ Public Class dic_fa_en_complete
 
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_en_complete_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Softgroup.NetButton.License.LicenseKey = "YOUR-NETBUTTON-LICENSE-KEY"
             Softgroup.NetButton.License.LicenseName = "Sample Licensee"

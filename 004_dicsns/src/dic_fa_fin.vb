@@ -73,7 +73,7 @@ Public Class dic_fa_fin
     ''' KeyPreview is set on the form, so these keys work whichever control has focus. The F2, F6
     ''' and F7 targets are chosen by tab index and must follow the page order.
     ''' </summary>
-    Private Sub dic_fa_en_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub dic_fa_fin_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
@@ -106,7 +106,7 @@ Public Class dic_fa_fin
         End Select
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_fin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Softgroup.NetButton.License.LicenseKey = "YOUR_NETBUTTON_LICENSE_KEY"
             Softgroup.NetButton.License.LicenseName = "Sample Licensee"

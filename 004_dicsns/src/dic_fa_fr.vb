@@ -58,7 +58,7 @@ Public Class dic_fa_fr
     ''' KeyPreview is True, so these keys reach the form before the focused control. F2, F6 and F7
     ''' go to the handler for the current tab: 0 is French to Persian, 1 is Persian to French.
     ''' </summary>
-    Private Sub dic_fa_en_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub dic_fa_fr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
 
         Select Case e.KeyCode
@@ -95,7 +95,7 @@ Public Class dic_fa_fr
         End Select
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_fr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Softgroup.NetButton.License.LicenseKey = "YOUR-NETBUTTON-LICENSE-KEY"
             Softgroup.NetButton.License.LicenseName = "Example Licensee"

@@ -49,7 +49,7 @@ Public Class dic_fa_ger
     ''' <summary>
     ''' KeyPreview is True, so these keys reach the form even while a text box or grid has focus.
     ''' </summary>
-    Private Sub dic_fa_en_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub dic_fa_ger_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Close()
@@ -86,7 +86,7 @@ Public Class dic_fa_ger
         End Select
     End Sub
 
-    Private Sub dic_fa_ar_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_ger_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Softgroup.NetButton.License.LicenseKey = "YOUR_NETBUTTON_LICENSE_KEY"
             Softgroup.NetButton.License.LicenseName = "SampleLicensee"

@@ -72,7 +72,7 @@ Public Class dic_fa_ita
     ''' F6 and F7 go to the handler for the selected dictionary tab; the form's sender and key
     ''' arguments are passed through. F9 stops speech on either tab.
     ''' </summary>
-    Private Sub dic_fa_en_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub dic_fa_ita_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Select Case e.KeyCode
             Case Keys.Escape
@@ -103,7 +103,7 @@ Public Class dic_fa_ita
         End Select
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_ita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             Softgroup.NetButton.License.LicenseKey = "YOUR_NETBUTTON_LICENSE_KEY"

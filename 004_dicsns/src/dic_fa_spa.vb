@@ -59,7 +59,7 @@ Public Class dic_fa_spa
     ''' KeyPreview is set on the form, so these keys work while a text box has focus. F6 and F7 read
     ''' the front and back of the current page.
     ''' </summary>
-    Private Sub dic_fa_en_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub dic_fa_spa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Select Case e.KeyCode
             Case Keys.Escape
@@ -102,7 +102,7 @@ Public Class dic_fa_spa
         End Select
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_spa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Set your license key and license name
             Softgroup.NetButton.License.LicenseKey = "YOUR_LICENSE_KEY"

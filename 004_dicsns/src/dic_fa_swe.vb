@@ -61,7 +61,7 @@ Public Class dic_fa_swe
     ''' KeyPreview is on, so these keys reach the form whatever control has focus. F2, F6 and F7 act
     ''' on the tab that is currently open.
     ''' </summary>
-    Private Sub dic_fa_en_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub dic_fa_swe_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         Select Case e.KeyCode
             Case Keys.Escape
@@ -97,7 +97,7 @@ Public Class dic_fa_swe
 
     End Sub
 
-    Private Sub dic_fa_ar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dic_fa_swe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Licensing errors are ignored so that the form still opens.
         Try
             Softgroup.NetButton.License.LicenseKey = "YOUR_LICENSE_KEY"

@@ -65,7 +65,7 @@ Public Class EbookTests
         Find(Of CheckBox)(f, "CheckBox2").Checked = True
         Find(Of TextBox)(f, "TextBox3").Text = "روز"
         Assert.Equal(4, articles.Rows.Count)
-        Run(f, "ebooks_KeyDown", f, New KeyEventArgs(Keys.Escape))
+        Run(f, "salamat_KeyDown", f, New KeyEventArgs(Keys.Escape))
         Assert.True(f.IsDisposed)
     End Sub
 End Class
