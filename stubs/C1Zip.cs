@@ -27,10 +27,10 @@ namespace C1.C1Zip
             path = fileName;
         }
 
-        /// <summary>Opens the archive, creating it when it is missing (as C1Zip does).</summary>
+        /// <summary>Opens an existing archive; a missing one is an error.</summary>
         public void Open(string fileName)
         {
-            if (!File.Exists(fileName)) Create(fileName);
+            if (!File.Exists(fileName)) throw new FileNotFoundException("Zip file not found", fileName);
             path = fileName;
         }
 

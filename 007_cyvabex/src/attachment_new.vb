@@ -221,9 +221,8 @@ Public Class attachment_new
             ' carry over.
             If IO.File.Exists(zip) Then
                 IO.File.Delete(zip)
-            Else
-                ff.Create(zip)
             End If
+            ff.Create(zip)
             ff.Password = "422422"
             ff.CompressionLevel = -1
             ff.Open(zip)
