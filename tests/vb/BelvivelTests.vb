@@ -105,6 +105,10 @@ Public Class BelvivelTests
         Click(f, "Button1")
         Dim anywhere As Integer = CInt(Find(Of Label)(f, "Label8").Text)
         Assert.True(anywhere >= 3)
+        ' Down in the search box steps through the hits.
+        Find(Of TextBox)(f, "TextBox2").Focus()
+        Run(f, "qoran_form_KeyDown", f, New KeyEventArgs(Keys.Down))
+        Assert.Equal(1, Member(Of BindingSource)(f, "QuransesearchBindingSource").Position)
         ' Clearing "exact" searches again at once: now the word must begin the verse.
         exact.Checked = False
         Assert.Equal("1", Find(Of Label)(f, "Label8").Text)
