@@ -232,7 +232,7 @@ Module public_objects
     ''' <summary>
     ''' Maps text length to a part count. Each part after the first holds diff fewer characters.
     ''' With length 70 and diff 3: 1–70 is 1 part, 71–137 is 2, 138–204 is 3, 205–271 is 4, and
-    ''' 272–337 is 5.
+    ''' 272–338 is 5.
     ''' </summary>
     Function msg_len_new(ByVal msgg As String, ByVal message_lengh As Integer, ByVal diff As Integer) As Integer
         Dim len1 As Integer = 0
@@ -247,7 +247,7 @@ Module public_objects
             len1 = 3
         ElseIf len_m >= ((length * 3) - (diff * 2)) + 1 AndAlso len_m <= length * 4 - (diff * 3) Then
             len1 = 4
-        ElseIf len_m >= ((length * 4) - (diff * 3)) + 1 AndAlso len_m <= (length * 5) - (diff * 4) - 1 Then
+        ElseIf len_m >= ((length * 4) - (diff * 3)) + 1 AndAlso len_m <= (length * 5) - (diff * 4) Then
             len1 = 5
         ElseIf len_m = 0 Then
             len1 = 0
@@ -294,9 +294,10 @@ Module public_objects
         End Select
 
         mess_len.Text = ms.Length
-        prog_bar.Maximum = message_maximum * per_length
-        ' Caps typed input at max parts × per-part length, e.g. 5 × 70 = 350 characters.
-        mess_box.MaxLength = message_maximum * per_length
+        prog_bar.Maximum = message_maximum * per_length - (message_maximum - 1) * diff
+        ' Caps typed input at what the parts hold, each after the first diff fewer, e.g. 5 × 70 - 4 × 3 = 338
+        ' characters.
+        mess_box.MaxLength = prog_bar.Maximum
         prog_bar.Value = ms.Length
     End Sub
     Function len_calc_length(ByVal mess_box As String, ByVal lang As String) As Integer

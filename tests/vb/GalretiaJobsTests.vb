@@ -121,6 +121,21 @@ Public Class GalretiaJobsTests
         Assert.Equal("ارسال شد", CStr(Scalar("SELECT status FROM send_sms WHERE mobile = '09120000000'")))
     End Sub
 
+    <Fact>
+    Public Sub Sms_length_counts_the_parts_and_caps_the_box_at_what_they_hold()
+        ' Persian messages: at most 5 parts of 70, each after the first 3 fewer, at 100 a part.
+        major.sett_writer2_all(1, "5", "sms_v2010")
+        major.sett_writer2_all(2, "70", "sms_v2010")
+        major.sett_writer2_all(37, "3", "sms_v2010")
+        major.sett_writer2_all(15, "100", "sms_v2010")
+        Dim box As New TextBox With {.Text = New String("س"c, 338)}
+        Dim count As New Label, price As New Label
+        galretia_public_objects("len_calc", box, count, New Label, New ProgressBar, New RadioButton With {.Checked = True}, price)
+        Assert.Equal("5 پیامک", count.Text)
+        Assert.Equal("500", price.Text)
+        Assert.Equal(338, box.MaxLength)
+    End Sub
+
     ''' <summary>galretia's module public_objects is Friend: its helpers are called as the suite's code calls them.</summary>
     Private Shared Function galretia_public_objects(ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return GetType(galretia.master).Assembly.GetType("galretia.public_objects").GetMethod(name).Invoke(Nothing, args)
