@@ -252,9 +252,9 @@ Partial Public Class master
     Public Function persian_num_to_en(ByVal msg_txtt As String) As String
         Dim p As String
         p = msg_txtt
-        ' Only the ten Arabic-Indic digit characters listed are mapped. Every other character
-        ' passes through unchanged.
+        ' Arabic-Indic and Persian digits are mapped. Every other character passes through unchanged.
         p = p.Replace("٠", 0).Replace("١", 1).Replace("٢", 2).Replace("٣", 3).Replace("٤", 4).Replace("٥", 5).Replace("٦", 6).Replace("٧", 7).Replace("٨", 8).Replace("٩", 9)
+        p = p.Replace("۰", 0).Replace("۱", 1).Replace("۲", 2).Replace("۳", 3).Replace("۴", 4).Replace("۵", 5).Replace("۶", 6).Replace("۷", 7).Replace("۸", 8).Replace("۹", 9)
         Return p
     End Function
 

@@ -51,6 +51,11 @@ Public Class GalretiaTests
     End Sub
 
     <Fact>
+    Public Sub Persian_and_Arabic_digits_become_plain_digits()
+        Assert.Equal("1402/07/15 ٪", major.persian_num_to_en("۱۴۰۲/٠٧/۱۵ ٪"))
+    End Sub
+
+    <Fact>
     Public Sub Progress_window_shows_its_text_and_closes()
         major.show_hide_progress(2)
         major.show_hide_progress(1, "در حال ارسال")
